@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CMenu2PtVi2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLifeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtLife10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Trainer1Rarity As System.Windows.Forms.ComboBox
+    Friend WithEvents Trainer1Lv As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer1Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer1Type As System.Windows.Forms.CheckBox
+    Friend WithEvents Trainer1Rate As System.Windows.Forms.Label
+    Friend WithEvents Trainer1TotalRate As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrainingRarityCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents TrainingLvCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents TrainingRarity As System.Windows.Forms.ComboBox
+    Friend WithEvents TrainingLv As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TrainingTotalRateCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents TrainingTotalRate As System.Windows.Forms.Label
+    Friend WithEvents Trainer2Rarity As System.Windows.Forms.ComboBox
+    Friend WithEvents Trainer3Rarity As System.Windows.Forms.ComboBox
+    Friend WithEvents Trainer4Rarity As System.Windows.Forms.ComboBox
+    Friend WithEvents Trainer2Type As System.Windows.Forms.CheckBox
+    Friend WithEvents Trainer3Type As System.Windows.Forms.CheckBox
+    Friend WithEvents Trainer4Type As System.Windows.Forms.CheckBox
+    Friend WithEvents Trainer2Lv As System.Windows.Forms.NumericUpDown
+End Class

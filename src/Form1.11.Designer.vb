@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Trainer3Lv As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer4Lv As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer2Rate As System.Windows.Forms.Label
+    Friend WithEvents Trainer3Rate As System.Windows.Forms.Label
+    Friend WithEvents Trainer4Rate As System.Windows.Forms.Label
+    Friend WithEvents Trainer2Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer3Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer4Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Trainer2TotalRate As System.Windows.Forms.Label
+    Friend WithEvents Trainer3TotalRate As System.Windows.Forms.Label
+    Friend WithEvents Trainer4TotalRate As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TrainingTotalNumCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents TrainingTotalNum As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Trainer1NumTotal As System.Windows.Forms.Label
+    Friend WithEvents Trainer2NumTotal As System.Windows.Forms.Label
+    Friend WithEvents Trainer3NumTotal As System.Windows.Forms.Label
+    Friend WithEvents Trainer4NumTotal As System.Windows.Forms.Label
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents SupportContextMenuStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMenu3PtVoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVo10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtDa10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtViToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi3 As System.Windows.Forms.ToolStripMenuItem
+End Class

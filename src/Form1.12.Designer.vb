@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CMenu3PtVi4 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi5 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi6 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi7 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi8 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi9 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtVi10 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLifeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife0 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife1 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife2 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife3 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife4 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife5 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife6 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife7 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife8 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife9 As ToolStripMenuItem
+    Friend WithEvents CMenu3PtLife10 As ToolStripMenuItem
+    Friend WithEvents SetPotentialButton As Button
+    Friend WithEvents SetPotentialGroupBox As GroupBox
+    Friend WithEvents SetPtLifeUpDown As NumericUpDown
+    Friend WithEvents SetPtViUpDown As NumericUpDown
+    Friend WithEvents SetPtDaUpDown As NumericUpDown
+    Friend WithEvents SetPtVoUpDown As NumericUpDown
+    Friend WithEvents SetPtLifeUpDownLabel As Label
+    Friend WithEvents SetPtViUpDownLabel As Label
+    Friend WithEvents SetPtDaUpDownLabel As Label
+    Friend WithEvents SetPtVoUpDownLabel As Label
+    Friend WithEvents AutoFormationPotentialSetBox As CheckBox
+    Friend WithEvents AutoFormationMaxOverloadUpDown As NumericUpDown
+    Friend WithEvents AutoFormationMaxOverloadCaotionLabel As Label
+    Friend WithEvents CheckBox4 As CheckBox
+    Friend WithEvents CheckBox3 As CheckBox
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents Label29 As Label
+    Friend WithEvents BatchCalcTabPage As TabPage
+    Friend WithEvents BatchGroupBox As GroupBox
+    Friend WithEvents Label30 As Label
+    Friend WithEvents BatchCalcExplainLabel As Label
+    Friend WithEvents BatchTypeBox As ComboBox
+    Friend WithEvents BatchExportButton As Button
+    Friend WithEvents BatchCalcButton As Button
+    Friend WithEvents BatchDataGridView As DataGridView
+    Friend WithEvents BatchDifficultBox As ComboBox
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents BatchLvHighBox As ComboBox
+End Class

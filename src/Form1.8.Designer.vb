@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CMenuAblLvToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuAblLv10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMenuPtVoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVo10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtDa10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtViToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi7 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CMenuPtVi8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtVi10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLifeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuPtLife10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WinSizeLabel As System.Windows.Forms.Label
+    Friend WithEvents WinPosLabel As System.Windows.Forms.Label
+    Friend WithEvents WindowPositionHold As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMenu2PtVoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVo10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtDa10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtViToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenu2PtVi1 As System.Windows.Forms.ToolStripMenuItem
+End Class
