@@ -6,7 +6,6 @@ Imports Microsoft.VisualBasic.FileIO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Const WM_SETREDRAW As Integer = &HB
 
     Private Sub CaravanSaveButton_Click(sender As Object, e As EventArgs) Handles CaravanSaveButton.Click
 

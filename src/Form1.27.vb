@@ -3,7 +3,6 @@ Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Const WM_SETREDRAW As Integer = &HB
 
     ''' <summary>
     ''' All counters are local, so every call recounts IdolList from scratch and the display

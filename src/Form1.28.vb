@@ -1,7 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Const WM_SETREDRAW = &HB
     Private Sub Button3_Click_2(sender As Object, e As EventArgs) Handles Button3.Click
 
         ' Tag toggles between 0 and 1; any other Tag value changes nothing here, but the

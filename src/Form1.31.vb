@@ -4,7 +4,6 @@ Option Explicit On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Const WM_SETREDRAW As Integer = &HB
 
     '簡易編成関数
     Private Sub EasyEvaSys(sender As Object, e As EventArgs) Handles EasyEvaButton.Click
