@@ -203,17 +203,15 @@ Partial Public Class Form1
                 For J = 0 To 4
                     Select Case MemberTarget(I)
                         Case "スコアアップ", "オーバーロード", "コンセントレーション"
-                            If MemberTarget(J) = "スコアアップ" OrElse MemberTarget(J) = "オーバーロード" OrElse MemberTarget(I) = "キュートフォーカス" OrElse MemberTarget(I) = "クールフォーカス" OrElse MemberTarget(I) = "パッションフォーカス" OrElse MemberTarget(J) = "コンセントレーション" Then
+                            If MemberTarget(J) = "スコアアップ" OrElse MemberTarget(J) = "オーバーロード" OrElse MemberTarget(J) = "キュートフォーカス" OrElse MemberTarget(J) = "クールフォーカス" OrElse MemberTarget(J) = "パッションフォーカス" OrElse MemberTarget(J) = "コンセントレーション" Then
                                 _SkillCount += 1
                             End If
                         Case "コンボボーナス", "オールラウンド"
-                            If MemberTarget(J) = "コンボボーナス" OrElse MemberTarget(J) = "オールラウンド" OrElse MemberTarget(I) = "キュートフォーカス" OrElse MemberTarget(I) = "クールフォーカス" OrElse MemberTarget(I) = "パッションフォーカス" Then
+                            If MemberTarget(J) = "コンボボーナス" OrElse MemberTarget(J) = "オールラウンド" OrElse MemberTarget(J) = "キュートフォーカス" OrElse MemberTarget(J) = "クールフォーカス" OrElse MemberTarget(J) = "パッションフォーカス" Then
                                 _SkillCount += 1
                             End If
                         Case "キュートフォーカス", "クールフォーカス", "パッションフォーカス"
-                            ' In this case MemberTarget(I) is itself a focus skill, so every J
-                            ' counts and a focus member always gets a count of 5.
-                            If MemberTarget(J) = "スコアアップ" OrElse MemberTarget(J) = "オーバーロード" OrElse MemberTarget(J) = "コンボボーナス" OrElse MemberTarget(J) = "オールラウンド" OrElse MemberTarget(I) = "キュートフォーカス" OrElse MemberTarget(I) = "クールフォーカス" OrElse MemberTarget(I) = "パッションフォーカス" OrElse MemberTarget(J) = "コンセントレーション" Then
+                            If MemberTarget(J) = "スコアアップ" OrElse MemberTarget(J) = "オーバーロード" OrElse MemberTarget(J) = "コンボボーナス" OrElse MemberTarget(J) = "オールラウンド" OrElse MemberTarget(J) = "キュートフォーカス" OrElse MemberTarget(J) = "クールフォーカス" OrElse MemberTarget(J) = "パッションフォーカス" OrElse MemberTarget(J) = "コンセントレーション" Then
                                 _SkillCount += 1
                             End If
                     End Select

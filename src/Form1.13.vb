@@ -394,18 +394,18 @@ Partial Public Class Form1
                 If j / ImageScale Mod AblInt(i) = 0 _
             AndAlso j / ImageScale <= FinalNote - 3 Then
                     CanvasA.FillRectangle(AblColorB, j, _
-                                          (AblIDolPictureBox.Height / 5) * i, _
-                                          ImageSub(i) * ImageScale, _
-                                          (AblIDolPictureBox.Height / 5))
+                                          CSng((AblIDolPictureBox.Height / 5) * i), _
+                                          CSng(ImageSub(i) * ImageScale), _
+                                          CSng((AblIDolPictureBox.Height / 5)))
                 ElseIf j / ImageScale Mod AblInt(i) = 0 Then
                     ' Starts later than FinalNote − 3 are still drawn on the member timeline, but
                     ' in gray.
                     AblColorB = Brushes.DarkGray
 
                     CanvasA.FillRectangle(AblColorB, j, _
-                                          (AblIDolPictureBox.Height / 5) * i, _
-                                          ImageSub(i) * ImageScale, _
-                                          (AblIDolPictureBox.Height / 5))
+                                          CSng((AblIDolPictureBox.Height / 5) * i), _
+                                          CSng(ImageSub(i) * ImageScale), _
+                                          CSng((AblIDolPictureBox.Height / 5)))
                 End If
             Next
 
@@ -420,17 +420,17 @@ Partial Public Class Form1
                             ImageSf = AblTgtPictureBox.Height / 6 * 0
 
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
 
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.NavajoWhite))
                             ImageSf = AblTgtPictureBox.Height / 6 * 5
 
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
 
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Violet))
                             ImageSf = AblTgtPictureBox.Height / 6 * 3
@@ -457,17 +457,17 @@ Partial Public Class Form1
                                 ImageSf = AblTgtPictureBox.Height / 6 * 0
 
                                 CanvasB.FillRectangle(AblColorP, j, _
-                                                      ImageSf, _
-                                                      ImageSub(i) * ImageScale, _
-                                                      AblTgtPictureBox.Height / 6)
+                                                      CSng(ImageSf), _
+                                                      CSng(ImageSub(i) * ImageScale), _
+                                                      CSng(AblTgtPictureBox.Height / 6))
 
                                 AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Gold))
                                 ImageSf = AblTgtPictureBox.Height / 6 * 1
 
                                 CanvasB.FillRectangle(AblColorP, j, _
-                                                      ImageSf, _
-                                                      ImageSub(i) * ImageScale, _
-                                                      AblTgtPictureBox.Height / 6)
+                                                      CSng(ImageSf), _
+                                                      CSng(ImageSub(i) * ImageScale), _
+                                                      CSng(AblTgtPictureBox.Height / 6))
                             End If
                         Next
                     End If
@@ -480,17 +480,17 @@ Partial Public Class Form1
                             ImageSf = AblTgtPictureBox.Height / 6 * 1
 
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
 
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.LawnGreen))
                             ImageSf = AblTgtPictureBox.Height / 6 * 2
 
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
                         End If
                     Next
                 ' Concentration fills the score lane and lays a red hatch over lane 5.
@@ -502,17 +502,17 @@ Partial Public Class Form1
                             ImageSf = AblTgtPictureBox.Height / 6 * 0
 
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
 
                             AblColorP = New Drawing2D.HatchBrush(Drawing2D.HatchStyle.Horizontal, Color.Red, Color.Transparent)
                             ImageSf = AblTgtPictureBox.Height / 6 * 5
 
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
                         End If
                     Next
                 ' Skill boost draws nothing on the effect timeline.
@@ -525,9 +525,9 @@ Partial Public Class Form1
                         If j / ImageScale Mod AblInt(i) = 0 _
                     AndAlso j / ImageScale <= FinalNote - 3 Then
                             CanvasB.FillRectangle(AblColorP, j, _
-                                                  ImageSf, _
-                                                  ImageSub(i) * ImageScale, _
-                                                  AblTgtPictureBox.Height / 6)
+                                                  CSng(ImageSf), _
+                                                  CSng(ImageSub(i) * ImageScale), _
+                                                  CSng(AblTgtPictureBox.Height / 6))
                         End If
                     Next
             End Select

@@ -129,8 +129,8 @@ Partial Public Class Form1
                     NumAllSSR(nnn, 4) = NumAllSSR(nnn, 4) + NumAllSSR(nnn, n)
                     NumAllSR(nnn, 4) = NumAllSR(nnn, 4) + NumAllSR(nnn, n)
                     NumSubSSR(nnn, 4) = NumSubSSR(nnn, 4) + NumSubSSR(nnn, n)
-                    NumAllSSR(3, 4) = NumAllSSR(3, 4) + NumSubSSR(nnn, n)
-                    NumAllSR(3, 4) = NumAllSR(3, 4) + NumSubSSR(nnn, n)
+                    NumAllSSR(3, 4) = NumAllSSR(3, 4) + NumAllSSR(nnn, n)
+                    NumAllSR(3, 4) = NumAllSR(3, 4) + NumAllSR(nnn, n)
                     NumSubSSR(3, 4) = NumSubSSR(3, 4) + NumSubSSR(nnn, n)
                 Next
 

@@ -411,6 +411,7 @@ Partial Public Class Form1
                         r.Delete()
                         ' Update writes the deletion to the database through the table adapter.
                         IdolListTableAdapter.Update(IdolDBDataSet.IdolList)
+                        MsgBox("削除が完了しました。", vbOKCancel + MsgBoxStyle.Information, "削除")
                         Exit Sub
                     End If
                 Next
@@ -418,7 +419,6 @@ Partial Public Class Form1
                 Exit Sub
             End If
         End If
-        MsgBox("削除が完了しました。", vbOKCancel + MsgBoxStyle.Information, "削除")
     End Sub
 
 

@@ -70,7 +70,7 @@ Partial Public Class Form1
         DrawAblGrahic()
     End Sub
 
-    Private Sub VersionLabel_Click(sender As Object, e As MouseEventArgs)
+    Private Sub VersionLabel_Click(sender As Object, e As MouseEventArgs) Handles VersionLabel.MouseClick
 
         Try
             Process.Start("https://social.example/calc_author")

@@ -46,14 +46,14 @@ Partial Class Form1
             ' Appending "" also turns Nothing into "", so missing and empty skill types are
             ' both skipped.
             If row.SklType & "" = "" Then Continue For
-            Select Case row.SklType
+            Select Case row.SklTgt
                 Case "全アピール"
                     If CheckedListBox5.GetItemChecked(0) = False Then Continue For
                 Case "ボーカル"
                     If CheckedListBox5.GetItemChecked(1) = False Then Continue For
                 Case "ダンス"
                     If CheckedListBox5.GetItemChecked(2) = False Then Continue For
-                Case "ダンス"
+                Case "ビジュアル"
                     If CheckedListBox5.GetItemChecked(3) = False Then Continue For
                 Case Else
                     If CheckedListBox5.GetItemChecked(4) = False Then Continue For

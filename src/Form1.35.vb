@@ -219,7 +219,7 @@ Partial Public Class Form1
     ''' caption red. Clicking the red caption again resets all captions and lists this idol's cards
     ''' instead.
     ''' </summary>
-    Private Sub Label117_Click(ByVal sender As System.Windows.Forms.Label, ByVal e As System.EventArgs)
+    Private Sub Label117_Click(ByVal sender As System.Windows.Forms.Label, ByVal e As System.EventArgs) Handles ProfAgeCaptionLabel.Click, ProfTypeCaptionLabel.Click, ProfHeightCaptionLabel.Click, ProfWeightCaptionLabel.Click, ProfBloodTypeCaptionLabel.Click, ProfDominantHandCaptionLabel.Click, ProfBustCaptionLabel.Click, ProfWaistCaptionLabel.Click, Label114.Click, ProfBirthdayCaptionLabel.Click, ProfSunSignCaptionLabel.Click, ProfBirthplaceCaptionLabel.Click
         Dim ProfText As String
         Dim ProfRow As PotentialDBDataSet.IdolProfileRow
         ProfText = ProfNameBox.Text

@@ -578,7 +578,7 @@ Partial Public Class Form1
 
     End Sub
     Private Sub dataGridViewComboBox_SelectedIndexChanged(
-        ByVal sender As Object, ByVal e As EventArgs)
+        ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDown12.ValueChanged, NumericUpDown13.ValueChanged
         EventPointCalc()
     End Sub
 
