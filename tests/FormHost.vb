@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Test helper: runs the program's Form1 on one UI thread with a message loop, in a fresh folder
 ''' that holds IdolDB.accdb and PotentialDB.accdb made from the shipped SQL, and answers the

@@ -6,11 +6,6 @@
 ' Usage: mono DataServer.exe <folder> <port>
 ' Missing files get 404. One request per connection. Runs until killed.
 
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
-
 Module DataServer
 
     Sub Main(args As String())
