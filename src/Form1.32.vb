@@ -97,6 +97,8 @@ Partial Class Form1
 
         ' Duplicate keys collapse here, so each distinct combination is looked up only once.
         Dim sl As New HashSet(Of String)(AblList)
+        ' The unused slots are Nothing; Mono's FindString throws on Nothing where .NET finds nothing.
+        sl.Remove(Nothing)
         Dim slist(sl.Count - 1) As String
         sl.CopyTo(slist, 0)
         Dim CLBidx As Integer

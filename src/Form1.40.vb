@@ -275,6 +275,18 @@ Partial Public Class Form1
         AblSel()
     End Sub
 
+    Private ShownRaised As Boolean
+
+    ''' <summary>
+    ''' .NET raises Shown once; Mono raises it again each time the form becomes visible, and
+    ''' Form1_Shown makes the form visible itself.
+    ''' </summary>
+    Protected Overrides Sub OnShown(e As EventArgs)
+        If ShownRaised Then Exit Sub
+        ShownRaised = True
+        MyBase.OnShown(e)
+    End Sub
+
     ''' <summary>
     ''' Stores the press point that the MouseMove handlers start a drag from.
     ''' </summary>
