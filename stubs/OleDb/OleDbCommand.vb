@@ -1,8 +1,6 @@
 ' Stands in for System.Data.OleDb.OleDbCommand where the Access provider is missing (builds not
 ' made on Windows). The statement text goes to SQLite unchanged; its ? markers take the values of
 ' Parameters in their order, as with OLE DB.
-Imports System.Data.Common
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

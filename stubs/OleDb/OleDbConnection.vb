@@ -1,9 +1,6 @@
 ' Stands in for System.Data.OleDb.OleDbConnection where the Access provider is missing (builds not
 ' made on Windows). The connection string keeps its Access form; Open opens the file that Data
 ' Source names as a SQLite database through Mono.Data.Sqlite.
-Imports System.Data.Common
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

@@ -1,7 +1,6 @@
 ' Stands in for System.Data.OleDb.OleDbDataAdapter where the Access provider is missing (builds not
 ' made on Windows). Fill and Update are DbDataAdapter's own; this class only gives the four
 ' commands their OleDb type.
-Imports System.Data.Common
 
 Namespace Global.System.Data.OleDb
 

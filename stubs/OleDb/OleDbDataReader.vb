@@ -1,7 +1,6 @@
 ' Stands in for System.Data.OleDb.OleDbDataReader where the Access provider is missing (builds not
 ' made on Windows). Only the enumerator returns one, and the program reads it row by row with
 ' Read and GetString inside a Using block.
-Imports System.Data.Common
 
 Namespace Global.System.Data.OleDb
 

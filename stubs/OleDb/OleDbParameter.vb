@@ -1,7 +1,6 @@
 ' Stands in for System.Data.OleDb.OleDbParameter where the Access provider is missing (builds not
 ' made on Windows). It keeps what DbDataAdapter.Update reads (source column, version, null
 ' mapping) and the value handed to SQLite.
-Imports System.Data.Common
 
 Namespace Global.System.Data.OleDb
 

@@ -1,7 +1,6 @@
 ' Stands in for System.Data.OleDb.OleDbParameterCollection where the Access provider is missing
 ' (builds not made on Windows): the parameters of one command, in the order their values fill the
 ' ? markers.
-Imports System.Data.Common
 
 Namespace Global.System.Data.OleDb
 
