@@ -536,6 +536,9 @@ Partial Class Form1
         Me.CMenu3PtLife8 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CMenu3PtLife9 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CMenu3PtLife10 = New System.Windows.Forms.ToolStripMenuItem()
+        Dim FavoriteButtonStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim FavoriteButtonStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim FavoriteButtonStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.AblChangeButton = New System.Windows.Forms.Button()
         Me.ScaleCaptionLabel = New System.Windows.Forms.Label()
         Me.ScaleNumericUpDown = New System.Windows.Forms.NumericUpDown()
@@ -4819,29 +4822,29 @@ Partial Class Form1
         '
         'FavMember
         '
+        FavoriteButtonStyle1.NullValue = "設定"
+        Me.FavMember.DefaultCellStyle = FavoriteButtonStyle1
         Me.FavMember.HeaderText = "呼出"
         Me.FavMember.Name = "FavMember"
         Me.FavMember.ReadOnly = True
-        Me.FavMember.Text = "設定"
-        Me.FavMember.UseColumnTextForButtonValue = True
         Me.FavMember.Width = 40
         '
         'DataGridViewButtonColumn1
         '
+        FavoriteButtonStyle2.NullValue = "保存"
+        Me.DataGridViewButtonColumn1.DefaultCellStyle = FavoriteButtonStyle2
         Me.DataGridViewButtonColumn1.HeaderText = "保存"
         Me.DataGridViewButtonColumn1.Name = "DataGridViewButtonColumn1"
         Me.DataGridViewButtonColumn1.ReadOnly = True
-        Me.DataGridViewButtonColumn1.Text = "保存"
-        Me.DataGridViewButtonColumn1.UseColumnTextForButtonValue = True
         Me.DataGridViewButtonColumn1.Width = 40
         '
         'FavRemove
         '
+        FavoriteButtonStyle3.NullValue = "解散"
+        Me.FavRemove.DefaultCellStyle = FavoriteButtonStyle3
         Me.FavRemove.HeaderText = "解散"
         Me.FavRemove.Name = "FavRemove"
         Me.FavRemove.ReadOnly = True
-        Me.FavRemove.Text = "解散"
-        Me.FavRemove.UseColumnTextForButtonValue = True
         Me.FavRemove.Width = 40
         '
         'FavUnitName
