@@ -44,7 +44,7 @@ Public Class DBUpdateTests
         End Using
     End Sub
 
-    <Fact(Skip:="Mono's VB runtime throws NullReferenceException in the progress dialog of DownloadFile(showUI:=True) (Form1.24.vb:101); passes once showUI is False")>
+    <Fact>
     Public Sub DBUpdateRefillsTheTablesFromANewerServerFile()
         Using h As New FormHost()
             FormHost.Run(Sub()
@@ -57,6 +57,8 @@ Public Class DBUpdateTests
                              Assert.Equal("更新完了", f.DBUpdate.Text)
                              Assert.Equal(CDate("2030/01/01 12:00:00").ToShortDateString(), f.DBTime.Text)
                              Assert.NotNull(f.IdolDBDataSet.IdolList.FindBySearchName("R[新しい朝]白石なな"))
+                             Assert.NotNull(f.IdolDBDataSet.MusicList.FindByMusicTitle("あたらしいポストカード"))
+                             Assert.Equal(1480D, f.IdolDBDataSet.IdolList.FindBySearchName("N氷室れいな").Vo)
                              Assert.Equal(7D, f.IdolDBDataSet.IdolList.FindBySearchName("N氷室れいな").IdolNum)
                          End Sub)
             Assert.Equal(New FileInfo(Server.Served("IdolDB.accdb")).Length, New FileInfo(Path.Combine(h.Folder, "IdolDB.accdb")).Length)
@@ -67,8 +69,9 @@ End Class
 
 ''' <summary>
 ''' Runs stubs/DataServer on a free port over a folder that serves IdolDB.accdb (the shipped data
-''' with one more card, R[新しい朝]白石なな), and points http_proxy at it. Mono reads http_proxy once,
-''' at the first web request of the process, so all the tests share this one server.
+''' with one more card, R[新しい朝]白石なな, one more song and a higher Vo for N氷室れいな), and
+''' points http_proxy at it. Mono reads http_proxy once, at the first web request of the process,
+''' so all the tests share this one server.
 ''' </summary>
 Public Class DataServerFixture
     Implements IDisposable
@@ -85,6 +88,10 @@ Public Class DataServerFixture
         Dim sql = File.ReadAllLines(Path.Combine(here, "IdolDB.sql")).ToList()
         Dim i = sql.FindIndex(Function(l) l.Contains("('R[ひだまりの窓辺]白石なな'"))
         sql.Insert(i + 1, sql(i).Replace("R[ひだまりの窓辺]", "R[新しい朝]"))
+        i = sql.FindIndex(Function(l) l.Contains("'きらめきポストカード'"))
+        sql.Insert(i + 1, sql(i).Replace("きらめき", "あたらしい"))
+        i = sql.FindIndex(Function(l) l.Contains("('N氷室れいな'"))
+        sql(i) = sql(i).Replace("1380, 1520", "1480, 1520")
         File.WriteAllLines(Served("IdolDB.sql"), sql)
         FormHost.MakeDatabase(Served("IdolDB.sql"), Served("IdolDB.accdb"))
 
