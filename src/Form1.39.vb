@@ -411,12 +411,11 @@ Partial Public Class Form1
                 SearchData(1) = CType(-1, String)
 
 
+                'ドラッグ開始位置をクリア
+                mouseDownPoint = Point.Empty
                 dgv.DoDragDrop(SearchData, _
                     DragDropEffects.Copy Or DragDropEffects.Move Or _
                     DragDropEffects.Link Or DragDropEffects.Scroll)
-
-                'ドラッグ開始位置をクリア
-                mouseDownPoint = Point.Empty
             End If
         End If
     End Sub
@@ -445,12 +444,11 @@ Partial Public Class Form1
                 ' An empty unit slot cannot be dragged.
                 If SearchData(0) = Nothing Then Exit Sub
 
+                'ドラッグ開始位置をクリア
+                mouseDownPoint = Point.Empty
                 dgv.DoDragDrop(SearchData, _
                     DragDropEffects.Copy Or DragDropEffects.Move Or _
                     DragDropEffects.Link Or DragDropEffects.Scroll)
-
-                'ドラッグ開始位置をクリア
-                mouseDownPoint = Point.Empty
             End If
         End If
     End Sub

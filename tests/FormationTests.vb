@@ -85,44 +85,63 @@ Public Class FormationTests
     End Sub
 
     ''' <summary>
-    ''' A real drag with X input (xdotool under Xvfb): press on an idol row, move past the drag
-    ''' size, move over a member row. Mono runs DoDragDrop in its own loop, so the drag is driven
-    ''' from outside. The drop is not checked: before DoDragDrop returns, Mono dispatches a mouse
-    ''' move to the idol grid while mouseDownPoint is still set (Form1.39:414-419), so a second drag
-    ''' starts and swallows the drop. Escape ends that second drag.
+    ''' Real drags with X input (xdotool under Xvfb): press on a row, move past the drag size,
+    ''' move over a member row and release there. Mono runs DoDragDrop in its own loop, so the
+    ''' drag is driven from outside.
     ''' </summary>
     <Fact>
-    Public Sub PressAndMoveOnTheIdolListDragsOntoTheMemberRows()
+    Public Sub DragsFromTheIdolListAndBetweenMemberRowsLandOnRelease()
         Using h As New FormHost()
-            Dim source, target As Point
             FormHost.Run(Sub()
                              Dim f = h.Form
-                             Dim r = f.IdolDataGridView.GetCellDisplayRectangle(3, 2, False)
-                             source = f.IdolDataGridView.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
-                             r = f.MemberDataGridView.GetCellDisplayRectangle(2, 3, False)
-                             target = f.MemberDataGridView.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
-                             f.MemberDataGridView.ClearSelection()
+                             f.IdolDataGridView.Rows(0).Selected = True
+                             f.CenterToolStripMenuItem.PerformClick()
+                             f.IdolDataGridView.Rows(1).Selected = True
+                             f.GuestToolStripMenuItem.PerformClick()
                          End Sub)
-            Try
-                Xdo("mousemove {0} {1} sleep 0.2 mousedown 1 sleep 0.2 mousemove {2} {3} sleep 0.2 mousemove {4} {5} sleep 0.2 mousemove {6} {7}",
-                    source.X, source.Y, source.X + 10, source.Y + 10, target.X, target.Y, target.X + 2, target.Y + 1)
-                ' The drag reaches MemberDataGridView: its DragOver selects the row under the pointer.
-                Dim selected As Integer = -1
-                For i = 1 To 50
-                    FormHost.Run(Sub()
-                                     If h.Form.MemberDataGridView.SelectedRows.Count = 1 Then selected = h.Form.MemberDataGridView.SelectedRows(0).Index
-                                 End Sub)
-                    If selected >= 0 Then Exit For
-                    Thread.Sleep(100)
-                Next
-                Assert.Equal(3, selected)
-                FormHost.Run(Sub() Assert.Equal(2, h.Form.IdolDataGridView.SelectedRows(0).Index))
-            Finally
-                Xdo("mouseup 1 sleep 0.3 key Escape sleep 0.3 mousemove 0 0")
-                h.Pump()
-            End Try
+            ' Idol list onto an empty row, then onto that occupied row.
+            Drag(h, h.Form.IdolDataGridView, 2, 3, Function(f) Member(f, 3) = Idol(f, 2))
+            Drag(h, h.Form.IdolDataGridView, 4, 3, Function(f) Member(f, 3) = Idol(f, 4))
+            ' Guest row onto the centre row swaps them, and the leader labels follow.
+            Drag(h, h.Form.MemberDataGridView, 5, 0, Function(f) Member(f, 0) = Idol(f, 1))
+            FormHost.Run(Sub()
+                             Dim f = h.Form
+                             Assert.Equal(Idol(f, 0), Member(f, 5))
+                             Assert.Equal(Idol(f, 1, "SklType"), f.CenterTypeLabel.Text)
+                             Assert.Equal(Idol(f, 0, "SklType"), f.GuestTypeLabel.Text)
+                         End Sub)
             Assert.Empty(h.Dialogs)
         End Using
+    End Sub
+
+    ''' <summary>Drags a row of the grid onto a member row and waits until the drop shows.</summary>
+    Private Shared Sub Drag(h As FormHost, grid As DataGridView, row As Integer, targetRow As Integer, landed As Func(Of CGCalc.Form1, Boolean))
+        Dim source, target As Point
+        FormHost.Run(Sub()
+                         Dim r = grid.GetCellDisplayRectangle(3, row, False)
+                         source = grid.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
+                         r = h.Form.MemberDataGridView.GetCellDisplayRectangle(2, targetRow, False)
+                         target = h.Form.MemberDataGridView.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
+                         h.Form.MemberDataGridView.ClearSelection()
+                     End Sub)
+        Xdo("mousemove {0} {1} sleep 0.2 mousedown 1 sleep 0.2 mousemove {2} {3} sleep 0.2 mousemove {4} {5} sleep 0.2 mousemove {6} {7}",
+            source.X, source.Y, source.X + 10, source.Y + 10, target.X, target.Y, target.X + 2, target.Y + 1)
+        ' The release waits until the drag is over the target: its DragOver selects that row.
+        Dim done As Boolean = False
+        For i = 1 To 50
+            FormHost.Run(Sub() done = h.Form.MemberDataGridView.SelectedRows.Cast(Of DataGridViewRow).Any(Function(m) m.Index = targetRow))
+            If done Then Exit For
+            Thread.Sleep(100)
+        Next
+        Xdo("mouseup 1")
+        For i = 1 To 50
+            FormHost.Run(Sub() done = landed(h.Form))
+            If done Then Exit For
+            Thread.Sleep(100)
+        Next
+        Xdo("mousemove 0 0")
+        h.Pump()
+        Assert.True(done, "drop onto member row " & targetRow)
     End Sub
 
     Private Shared Sub Xdo(format As String, ParamArray args As Object())
