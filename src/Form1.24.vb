@@ -133,7 +133,7 @@ Partial Public Class Form1
     Private Sub CaptureButton_Click(sender As Object, e As EventArgs) Handles CaptureButton.Click
         Try
             Dim bmp As Bitmap
-            Dim imgPath As String = ".\Cap"
+            Dim imgPath As String = "Cap"
             Dim rect = Me.Bounds
 
             Dim Sert As Integer

@@ -192,7 +192,11 @@ Public Class CalculationTests
                              ' edge (the default place does), so the window is moved inside first.
                              f.Location = New Point(0, 0)
                              f.CaptureButton.PerformClick()
-                             Assert.Contains(Directory.GetFiles(h.Folder), Function(p) p.EndsWith("Cap00001.jpg"))
+                             f.CaptureButton.PerformClick()
+                             Dim files = Directory.GetFiles(h.Folder).Select(Function(p) Path.GetFileName(p)).ToList()
+                             Assert.Contains("Cap00001.jpg", files)
+                             Assert.Contains("Cap00002.jpg", files)
+                             Assert.DoesNotContain(files, Function(n) n.Contains("\"))
 
                              f.CopyButton.PerformClick()
                              Dim text = Clipboard.GetText()
