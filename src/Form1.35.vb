@@ -209,7 +209,7 @@ Partial Public Class Form1
         If IsNothing(ProfRow) Then
             Exit Sub
         Else
-            ComboBox1.Text = ProfRow.ProfName
+            BeginInvoke(Sub() ComboBox1.Text = ProfRow.ProfName)
         End If
     End Sub
 

@@ -98,12 +98,11 @@ Public Class ProfileTests
                              ' Choosing a listed idol shows her profile.
                              ClickLabel(f.Label114)
                              Dim nana = f.ProfileListView.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "白石なな")
-                             ' Mono's Selected setter throws when the handler empties the list, so the
-                             ' grid's own event is raised as a click would raise it.
                              nana.Focused = True
-                             GetType(ListView).GetMethod("OnItemSelectionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                 Invoke(f.ProfileListView, {New ListViewItemSelectionChangedEventArgs(nana, nana.Index, True)})
+                             nana.Selected = True
+                             Application.DoEvents()
                              Assert.Equal({"白石なな", "しらいしなな"}, {f.ProfNameBox.Text, f.ProfKanaLabel.Text})
+                             Assert.True(f.Visible)
                          End Sub)
         End Using
     End Sub
