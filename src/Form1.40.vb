@@ -296,4 +296,14 @@ Partial Public Class Form1
         If e.Button = MouseButtons.Left Then mouseDownPoint = e.Location
     End Sub
 
+    ''' <summary>
+    ''' Mono never raises CellContextMenuStripNeeded, so a right click on a row prepares the
+    ''' potential submenus here. On .NET they are prepared twice, with the same result.
+    ''' </summary>
+    Private Sub IdolDataGridView_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles IdolDataGridView.CellMouseDown
+        If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 Then
+            IdolDataGridView_CellContextMenuStripNeeded(sender, New DataGridViewCellContextMenuStripNeededEventArgs(e.ColumnIndex, e.RowIndex))
+        End If
+    End Sub
+
 End Class

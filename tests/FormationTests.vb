@@ -144,7 +144,7 @@ Public Class FormationTests
         Assert.True(done, "drop onto member row " & targetRow)
     End Sub
 
-    Private Shared Sub Xdo(format As String, ParamArray args As Object())
+    Friend Shared Sub Xdo(format As String, ParamArray args As Object())
         Using p = Process.Start(New ProcessStartInfo("xdotool", String.Format(format, args)) With {.UseShellExecute = False})
             p.WaitForExit()
             Assert.Equal(0, p.ExitCode)

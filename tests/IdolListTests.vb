@@ -240,9 +240,9 @@ Public Class IdolListTests
     <Fact>
     Public Sub PotentialMenusSetThePotentialOfMemberIdolAndSupport()
         Using h As New FormHost()
+            Dim pts = h.Form.PotentialDBDataSet.IdolPotential
             FormHost.Run(Sub()
                              Dim f = h.Form
-                             Dim pts = f.PotentialDBDataSet.IdolPotential
                              ' Member grid: a unit member, and the guest (whose boxes take the value).
                              SelectIdol(f, "SR[静寂の図書館]黒川みお")
                              f.CenterToolStripMenuItem.PerformClick()
@@ -252,10 +252,37 @@ Public Class IdolListTests
                              SelectMember(f, 5)
                              f.CMenuPtDa7.PerformClick()
                              Assert.Equal("7", f.GuestDaPtBox.Text)
-                             ' Idol grid.
-                             SelectIdol(f, "R[小さな冒険]橘ことね")
-                             f.CMenu2PtVi9.PerformClick()
-                             Assert.Equal({7, 0, 9, 0, 16}, Pt(pts.FindByPtIdolName("橘ことね")))
+                         End Sub)
+            ' Idol grid: a real right click on another idol's row selects her and shows her values
+            ' in the submenus, and the value chosen there is hers.
+            Dim click As Point
+            FormHost.Run(Sub()
+                             Dim f = h.Form
+                             SelectIdol(f, "SR[静寂の図書館]黒川みお")
+                             Dim row = RowOf(f.IdolDataGridView, f.SearchName.Name, "R[小さな冒険]橘ことね")
+                             f.IdolDataGridView.FirstDisplayedScrollingRowIndex = row.Index
+                             Dim r = f.IdolDataGridView.GetCellDisplayRectangle(3, row.Index, False)
+                             click = f.IdolDataGridView.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
+                         End Sub)
+            FormationTests.Xdo("mousemove {0} {1} sleep 0.2 click 3 sleep 0.5", click.X, click.Y)
+            Try
+                FormHost.Run(Sub()
+                                 Dim f = h.Form
+                                 Assert.Equal("R[小さな冒険]橘ことね", CStr(f.IdolDataGridView.SelectedRows(0).Cells(f.SearchName.Name).Value))
+                                 Assert.Equal({"ポテンシャル(Vo=7)", "ポテンシャル(Da=0)", "ポテンシャル(Vi=3)", "ポテンシャル(Life=0)"},
+                                              {f.CMenu2PtVoToolStripMenuItem.Text, f.CMenu2PtDaToolStripMenuItem.Text, f.CMenu2PtViToolStripMenuItem.Text, f.CMenu2PtLifeToolStripMenuItem.Text})
+                                 Assert.True(f.CMenu2PtVo7.Checked AndAlso f.CMenu2PtDa0.Checked AndAlso f.CMenu2PtVi3.Checked AndAlso f.CMenu2PtLife0.Checked)
+                                 Assert.False(f.CMenu2PtVo0.Checked OrElse f.CMenu2PtVi0.Checked)
+                                 f.CMenu2PtVi9.PerformClick()
+                                 Assert.Equal({7, 0, 9, 0, 16}, Pt(pts.FindByPtIdolName("橘ことね")))
+                                 Assert.Equal({3, 4, 1, 0, 8}, Pt(pts.FindByPtIdolName("黒川みお")))
+                             End Sub)
+            Finally
+                FormationTests.Xdo("key Escape sleep 0.3 mousemove 0 0")
+                h.Pump()
+            End Try
+            FormHost.Run(Sub()
+                             Dim f = h.Form
                              ' Support grid: the raised idol moves up, and the selection follows her.
                              f.MemberTab.SelectedTab = f.SupportTabPage
                              Dim s = f.SupportDataGridView
