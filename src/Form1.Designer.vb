@@ -2033,7 +2033,7 @@ Partial Class Form1
         Me.DetailScoreBox.Controls.Add(Me.ScoreChanceLabel5)
         Me.DetailScoreBox.Location = New System.Drawing.Point(455, 118)
         Me.DetailScoreBox.Name = "DetailScoreBox"
-        Me.DetailScoreBox.Size = New System.Drawing.Size(260, 114)
+        Me.DetailScoreBox.Size = New System.Drawing.Size(266, 114)
         Me.DetailScoreBox.TabIndex = 9
         Me.DetailScoreBox.Text = "スコア予測"
         '
@@ -2085,7 +2085,7 @@ Partial Class Form1
         'ScoreChanceLabel1
         '
         Me.ScoreChanceLabel1.AutoSize = True
-        Me.ScoreChanceLabel1.Location = New System.Drawing.Point(190, 20)
+        Me.ScoreChanceLabel1.Location = New System.Drawing.Point(214, 20)
         Me.ScoreChanceLabel1.Name = "ScoreChanceLabel1"
         Me.ScoreChanceLabel1.Size = New System.Drawing.Size(7, 12)
         Me.ScoreChanceLabel1.TabIndex = 5
@@ -2103,7 +2103,7 @@ Partial Class Form1
         'ScoreChanceLabel2
         '
         Me.ScoreChanceLabel2.AutoSize = True
-        Me.ScoreChanceLabel2.Location = New System.Drawing.Point(190, 38)
+        Me.ScoreChanceLabel2.Location = New System.Drawing.Point(214, 38)
         Me.ScoreChanceLabel2.Name = "ScoreChanceLabel2"
         Me.ScoreChanceLabel2.Size = New System.Drawing.Size(7, 12)
         Me.ScoreChanceLabel2.TabIndex = 7
@@ -2121,7 +2121,7 @@ Partial Class Form1
         'ScoreChanceLabel3
         '
         Me.ScoreChanceLabel3.AutoSize = True
-        Me.ScoreChanceLabel3.Location = New System.Drawing.Point(190, 56)
+        Me.ScoreChanceLabel3.Location = New System.Drawing.Point(214, 56)
         Me.ScoreChanceLabel3.Name = "ScoreChanceLabel3"
         Me.ScoreChanceLabel3.Size = New System.Drawing.Size(7, 12)
         Me.ScoreChanceLabel3.TabIndex = 9
@@ -2139,7 +2139,7 @@ Partial Class Form1
         'ScoreChanceLabel4
         '
         Me.ScoreChanceLabel4.AutoSize = True
-        Me.ScoreChanceLabel4.Location = New System.Drawing.Point(190, 74)
+        Me.ScoreChanceLabel4.Location = New System.Drawing.Point(214, 74)
         Me.ScoreChanceLabel4.Name = "ScoreChanceLabel4"
         Me.ScoreChanceLabel4.Size = New System.Drawing.Size(7, 12)
         Me.ScoreChanceLabel4.TabIndex = 11
@@ -2157,7 +2157,7 @@ Partial Class Form1
         'ScoreChanceLabel5
         '
         Me.ScoreChanceLabel5.AutoSize = True
-        Me.ScoreChanceLabel5.Location = New System.Drawing.Point(190, 92)
+        Me.ScoreChanceLabel5.Location = New System.Drawing.Point(214, 92)
         Me.ScoreChanceLabel5.Name = "ScoreChanceLabel5"
         Me.ScoreChanceLabel5.Size = New System.Drawing.Size(7, 12)
         Me.ScoreChanceLabel5.TabIndex = 13

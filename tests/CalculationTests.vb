@@ -66,6 +66,13 @@ Public Class CalculationTests
                              Assert.True(Num(f.AverageScoreLabel) >= Num(f.ScoreFullComboLabel))
                              Assert.True(Num(f.MaxScoreLabel) >= Num(f.AverageScoreLabel))
                              Assert.True(Num(f.ScoreChanceLabel1) > 0)
+                             ' Each level's caption ends before its chance, which stays inside the box.
+                             Dim captions = {f.ScoreChanceCaptionLabel1, f.ScoreChanceCaptionLabel2, f.ScoreChanceCaptionLabel3, f.ScoreChanceCaptionLabel4, f.ScoreChanceCaptionLabel5}
+                             Dim chances = {f.ScoreChanceLabel1, f.ScoreChanceLabel2, f.ScoreChanceLabel3, f.ScoreChanceLabel4, f.ScoreChanceLabel5}
+                             For l = 0 To 4
+                                 Assert.True(captions(l).Right < chances(l).Left, captions(l).Text & " covers " & chances(l).Text)
+                                 Assert.True(chances(l).Right <= f.DetailScoreBox.Width, chances(l).Text & " is cut off")
+                             Next
                          End Sub)
             Assert.Empty(h.Dialogs)
         End Using
