@@ -118,31 +118,37 @@ Public Class FormationTests
     Private Shared Sub Drag(h As FormHost, grid As DataGridView, row As Integer, targetRow As Integer, landed As Func(Of CGCalc.Form1, Boolean))
         Dim source, target As Point
         FormHost.Run(Sub()
-                         Dim r = grid.GetCellDisplayRectangle(3, row, False)
-                         source = grid.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
-                         r = h.Form.MemberDataGridView.GetCellDisplayRectangle(2, targetRow, False)
-                         target = h.Form.MemberDataGridView.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
+                         source = CellOnScreen(grid, 3, row)
+                         target = CellOnScreen(h.Form.MemberDataGridView, 2, targetRow)
                          h.Form.MemberDataGridView.ClearSelection()
                      End Sub)
         Xdo("mousemove {0} {1} sleep 0.2 mousedown 1 sleep 0.2 mousemove {2} {3} sleep 0.2 mousemove {4} {5} sleep 0.2 mousemove {6} {7}",
             source.X, source.Y, source.X + 10, source.Y + 10, target.X, target.Y, target.X + 2, target.Y + 1)
         ' The release waits until the drag is over the target: its DragOver selects that row.
-        Dim done As Boolean = False
-        For i = 1 To 50
-            FormHost.Run(Sub() done = h.Form.MemberDataGridView.SelectedRows.Cast(Of DataGridViewRow).Any(Function(m) m.Index = targetRow))
-            If done Then Exit For
-            Thread.Sleep(100)
-        Next
+        WaitUntil(h, Function(f) f.MemberDataGridView.SelectedRows.Cast(Of DataGridViewRow).Any(Function(m) m.Index = targetRow))
         Xdo("mouseup 1")
-        For i = 1 To 50
-            FormHost.Run(Sub() done = landed(h.Form))
-            If done Then Exit For
-            Thread.Sleep(100)
-        Next
+        Dim done = WaitUntil(h, landed)
         Xdo("mousemove 0 0")
         h.Pump()
         Assert.True(done, "drop onto member row " & targetRow)
     End Sub
+
+    ''' <summary>Asks the form on its UI thread, every 100 ms for up to 5 s, until the condition holds.</summary>
+    Private Shared Function WaitUntil(h As FormHost, condition As Func(Of CGCalc.Form1, Boolean)) As Boolean
+        Dim done As Boolean = False
+        For i = 1 To 50
+            FormHost.Run(Sub() done = condition(h.Form))
+            If done Then Exit For
+            Thread.Sleep(100)
+        Next
+        Return done
+    End Function
+
+    ''' <summary>The screen point a little inside the left edge of a grid cell, at its middle height.</summary>
+    Friend Shared Function CellOnScreen(grid As DataGridView, column As Integer, row As Integer) As Point
+        Dim r = grid.GetCellDisplayRectangle(column, row, False)
+        Return grid.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
+    End Function
 
     Friend Shared Sub Xdo(format As String, ParamArray args As Object())
         Using p = Process.Start(New ProcessStartInfo("xdotool", String.Format(format, args)) With {.UseShellExecute = False})

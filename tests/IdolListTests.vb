@@ -261,8 +261,7 @@ Public Class IdolListTests
                              SelectIdol(f, "SR[静寂の図書館]黒川みお")
                              Dim row = RowOf(f.IdolDataGridView, f.SearchName.Name, "R[小さな冒険]橘ことね")
                              f.IdolDataGridView.FirstDisplayedScrollingRowIndex = row.Index
-                             Dim r = f.IdolDataGridView.GetCellDisplayRectangle(3, row.Index, False)
-                             click = f.IdolDataGridView.PointToScreen(New Point(r.X + 10, r.Y + r.Height \ 2))
+                             click = FormationTests.CellOnScreen(f.IdolDataGridView, 3, row.Index)
                          End Sub)
             FormationTests.Xdo("mousemove {0} {1} sleep 0.2 click 3 sleep 0.5", click.X, click.Y)
             Try
