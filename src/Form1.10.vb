@@ -107,12 +107,11 @@ Partial Public Class Form1
             ' Rows with no search name, including the grid's blank new row, are left untouched.
             If targetMemberRow.Cells(MemberSearchName.Name).Value Is Nothing Then
             Else
-                TargetIdolType = targetMemberRow.Cells(MemberIdolType.Name).Value
-                TargetIdolName = targetMemberRow.Cells(MemberIdolName.Name).Value
-
                 ' Re-armed for every row because the end of each row turns error handling off
                 ' again.
                 On Error Resume Next
+                TargetIdolType = targetMemberRow.Cells(MemberIdolType.Name).Value
+                TargetIdolName = targetMemberRow.Cells(MemberIdolName.Name).Value
 
                 ' All bonuses are summed onto a base of 1 and multiplied once at the end. For
                 ' example, song 0.3 + room 0.1 + slot 1.4 gives 2.8.
