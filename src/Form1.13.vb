@@ -155,7 +155,7 @@ Partial Public Class Form1
             AblMemType(0) = 1
         ElseIf Kcnt = 0 AndAlso Ccnt >= 1 AndAlso Pcnt = 0 Then
             AblMemType(1) = 1
-        ElseIf Kcnt = 0 AndAlso Ccnt = 0 AndAlso Pcnt >= 0 Then
+        ElseIf Kcnt = 0 AndAlso Ccnt = 0 AndAlso Pcnt >= 1 Then
             AblMemType(2) = 1
         End If
 
@@ -416,6 +416,7 @@ Partial Public Class Form1
                     For j = 1 To AblTgtPictureBox.Width
                         If j / ImageScale Mod AblInt(i) = 0 _
                     AndAlso j / ImageScale <= FinalNote - 3 Then
+                            AblColorP.Dispose()
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Tomato))
                             ImageSf = AblTgtPictureBox.Height / 6 * 0
 
@@ -424,6 +425,7 @@ Partial Public Class Form1
                                                   CSng(ImageSub(i) * ImageScale), _
                                                   CSng(AblTgtPictureBox.Height / 6))
 
+                            AblColorP.Dispose()
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.NavajoWhite))
                             ImageSf = AblTgtPictureBox.Height / 6 * 5
 
@@ -432,6 +434,7 @@ Partial Public Class Form1
                                                   CSng(ImageSub(i) * ImageScale), _
                                                   CSng(AblTgtPictureBox.Height / 6))
 
+                            AblColorP.Dispose()
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Violet))
                             ImageSf = AblTgtPictureBox.Height / 6 * 3
 
@@ -453,6 +456,7 @@ Partial Public Class Form1
                             If j / ImageScale Mod AblInt(i) = 0 _
                         AndAlso j / ImageScale <= FinalNote - 3 Then
 
+                                AblColorP.Dispose()
                                 AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Tomato))
                                 ImageSf = AblTgtPictureBox.Height / 6 * 0
 
@@ -461,6 +465,7 @@ Partial Public Class Form1
                                                       CSng(ImageSub(i) * ImageScale), _
                                                       CSng(AblTgtPictureBox.Height / 6))
 
+                                AblColorP.Dispose()
                                 AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Gold))
                                 ImageSf = AblTgtPictureBox.Height / 6 * 1
 
@@ -476,6 +481,7 @@ Partial Public Class Form1
                     For j = 1 To AblTgtPictureBox.Width
                         If j / ImageScale Mod AblInt(i) = 0 _
                     AndAlso j / ImageScale <= FinalNote - 3 Then
+                            AblColorP.Dispose()
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Gold))
                             ImageSf = AblTgtPictureBox.Height / 6 * 1
 
@@ -484,6 +490,7 @@ Partial Public Class Form1
                                                   CSng(ImageSub(i) * ImageScale), _
                                                   CSng(AblTgtPictureBox.Height / 6))
 
+                            AblColorP.Dispose()
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.LawnGreen))
                             ImageSf = AblTgtPictureBox.Height / 6 * 2
 
@@ -498,6 +505,7 @@ Partial Public Class Form1
                     For j = 1 To AblTgtPictureBox.Width
                         If j / ImageScale Mod AblInt(i) = 0 _
                     AndAlso j / ImageScale <= FinalNote - 3 Then
+                            AblColorP.Dispose()
                             AblColorP = New SolidBrush(Color.FromArgb(FinalInt(i), Color.Tomato))
                             ImageSf = AblTgtPictureBox.Height / 6 * 0
 
@@ -506,6 +514,7 @@ Partial Public Class Form1
                                                   CSng(ImageSub(i) * ImageScale), _
                                                   CSng(AblTgtPictureBox.Height / 6))
 
+                            AblColorP.Dispose()
                             AblColorP = New Drawing2D.HatchBrush(Drawing2D.HatchStyle.Horizontal, Color.Red, Color.Transparent)
                             ImageSf = AblTgtPictureBox.Height / 6 * 5
 
@@ -708,6 +717,8 @@ NextSkip:
             strFormat.Dispose()
         End If
 
+        If AblIDolPictureBox.Image IsNot Nothing Then AblIDolPictureBox.Image.Dispose()
+        If AblTgtPictureBox.Image IsNot Nothing Then AblTgtPictureBox.Image.Dispose()
         AblIDolPictureBox.Image = AblDrawJ
         AblTgtPictureBox.Image = AblDrawT
 
