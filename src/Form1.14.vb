@@ -3,12 +3,24 @@ Partial Public Class Form1
 
 #Region "フィールド"
 
+    Private ReadOnly styledFonts As New Dictionary(Of Tuple(Of Font, FontStyle), Font)()
+
 #Region "Control"
 #End Region
 
 #End Region
 
 #Region "メソッド"
+
+    Private Function GetStyledFont(ByVal baseFont As Font, ByVal style As FontStyle) As Font
+        Dim key As Tuple(Of Font, FontStyle) = Tuple.Create(baseFont, style)
+        Dim styled As Font = Nothing
+        If Not styledFonts.TryGetValue(key, styled) Then
+            styled = New Font(baseFont, style)
+            styledFonts.Add(key, styled)
+        End If
+        Return styled
+    End Function
 
 #Region "プライベートイベントハンドラ"
 
@@ -52,17 +64,23 @@ Partial Public Class Form1
         ' The horizontal midline sits at half the fixed 120 px height, at y = 60.
         g.DrawLine(p, 0, CType(Me.AblLifePictureBox.Height / 2, Integer), Me.AblLifePictureBox.Width, CType(Me.AblLifePictureBox.Height / 2, Integer))
         Dim myFont As New Font("MS UI Gothic", 9, FontStyle.Bold)
+        myFont.Dispose()
         myFont = New Font("MS UI Gothic", 8.5, FontStyle.Regular)
         ' The two-line caption starts 30 px above the bottom edge, at y = 90. Its vertical
         ' position does not change with the zoom because the height is fixed.
         g.DrawString("計算ボタンを押すと更新されます。" & System.Environment.NewLine & "緑は平均推移を示します。赤線範囲内に約90%で収束します。", myFont, Brushes.Black, 1, Me.AblLifePictureBox.Height - 30)
 
-        ' The pens and the Graphics are released here. The bitmap is not released, because the
-        ' PictureBox goes on showing it after this method returns.
+        ' The pens, the font and the Graphics are released here. The new bitmap is not released,
+        ' because the PictureBox goes on showing it after this method returns; the one it replaces is.
         p.Dispose()
         p2.Dispose()
+        myFont.Dispose()
         g.Dispose()
+        Dim oldImage As Image = Me.AblLifePictureBox.Image
         Me.AblLifePictureBox.Image = bmp
+        If oldImage IsNot Nothing Then
+            oldImage.Dispose()
+        End If
 
     End Sub
 
@@ -79,16 +97,16 @@ Partial Public Class Form1
                     ' Each rarity font is built from the grid's own font, so it keeps that family
                     ' and size and changes only the style. SSR is bold italic, SR and R are bold,
                     ' and N is regular.
-                    RowData.Cells(Me.Rarity.Name).Style.Font = New Font(Me.IdolDataGridView.Font, FontStyle.Bold Or FontStyle.Italic)
+                    RowData.Cells(Me.Rarity.Name).Style.Font = GetStyledFont(Me.IdolDataGridView.Font, FontStyle.Bold Or FontStyle.Italic)
                     RowData.Cells(Me.Rarity.Name).Style.ForeColor = Color.Crimson
                 Case "SR"
-                    RowData.Cells(Me.Rarity.Name).Style.Font = New Font(Me.IdolDataGridView.Font, FontStyle.Bold)
+                    RowData.Cells(Me.Rarity.Name).Style.Font = GetStyledFont(Me.IdolDataGridView.Font, FontStyle.Bold)
                     RowData.Cells(Me.Rarity.Name).Style.ForeColor = Color.Orange
                 Case "R"
-                    RowData.Cells(Me.Rarity.Name).Style.Font = New Font(Me.IdolDataGridView.Font, FontStyle.Bold)
+                    RowData.Cells(Me.Rarity.Name).Style.Font = GetStyledFont(Me.IdolDataGridView.Font, FontStyle.Bold)
                     RowData.Cells(Me.Rarity.Name).Style.ForeColor = Color.RoyalBlue
                 Case "N"
-                    RowData.Cells(Me.Rarity.Name).Style.Font = New Font(Me.IdolDataGridView.Font, FontStyle.Regular)
+                    RowData.Cells(Me.Rarity.Name).Style.Font = GetStyledFont(Me.IdolDataGridView.Font, FontStyle.Regular)
                     RowData.Cells(Me.Rarity.Name).Style.ForeColor = Color.Black
             End Select
 
@@ -194,16 +212,16 @@ Partial Public Class Form1
             Dim valRarity As Object = RowData.Cells(Me.MemberRarity.Name).Value
             Select Case valRarity
                 Case "SSR"
-                    RowData.Cells(Me.MemberRarity.Name).Style.Font = New Font(Me.MemberDataGridView.Font, FontStyle.Bold Or FontStyle.Italic)
+                    RowData.Cells(Me.MemberRarity.Name).Style.Font = GetStyledFont(Me.MemberDataGridView.Font, FontStyle.Bold Or FontStyle.Italic)
                     RowData.Cells(Me.MemberRarity.Name).Style.ForeColor = Color.Crimson
                 Case "SR"
-                    RowData.Cells(Me.MemberRarity.Name).Style.Font = New Font(Me.MemberDataGridView.Font, FontStyle.Bold)
+                    RowData.Cells(Me.MemberRarity.Name).Style.Font = GetStyledFont(Me.MemberDataGridView.Font, FontStyle.Bold)
                     RowData.Cells(Me.MemberRarity.Name).Style.ForeColor = Color.Orange
                 Case "R"
-                    RowData.Cells(Me.MemberRarity.Name).Style.Font = New Font(Me.MemberDataGridView.Font, FontStyle.Bold)
+                    RowData.Cells(Me.MemberRarity.Name).Style.Font = GetStyledFont(Me.MemberDataGridView.Font, FontStyle.Bold)
                     RowData.Cells(Me.MemberRarity.Name).Style.ForeColor = Color.RoyalBlue
                 Case "N"
-                    RowData.Cells(Me.MemberRarity.Name).Style.Font = New Font(Me.MemberDataGridView.Font, FontStyle.Regular)
+                    RowData.Cells(Me.MemberRarity.Name).Style.Font = GetStyledFont(Me.MemberDataGridView.Font, FontStyle.Regular)
                     RowData.Cells(Me.MemberRarity.Name).Style.ForeColor = Color.Black
             End Select
 
