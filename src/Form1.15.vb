@@ -13,16 +13,16 @@ Partial Public Class Form1
             ' than SSR, SR, R and N keep whatever style the cell already had.
             Select Case row.Cells(SupportRarity.Name).Value
                 Case "SSR"
-                    row.Cells(SupportRarity.Name).Style.Font = New System.Drawing.Font(SupportDataGridView.Font, FontStyle.Bold Or FontStyle.Italic)
+                    row.Cells(SupportRarity.Name).Style.Font = GetStyledFont(SupportDataGridView.Font, FontStyle.Bold Or FontStyle.Italic)
                     row.Cells(SupportRarity.Name).Style.ForeColor = Color.Crimson
                 Case "SR"
-                    row.Cells(SupportRarity.Name).Style.Font = New System.Drawing.Font(SupportDataGridView.Font, FontStyle.Bold)
+                    row.Cells(SupportRarity.Name).Style.Font = GetStyledFont(SupportDataGridView.Font, FontStyle.Bold)
                     row.Cells(SupportRarity.Name).Style.ForeColor = Color.Orange
                 Case "R"
-                    row.Cells(SupportRarity.Name).Style.Font = New System.Drawing.Font(SupportDataGridView.Font, FontStyle.Bold)
+                    row.Cells(SupportRarity.Name).Style.Font = GetStyledFont(SupportDataGridView.Font, FontStyle.Bold)
                     row.Cells(SupportRarity.Name).Style.ForeColor = Color.RoyalBlue
                 Case "N"
-                    row.Cells(SupportRarity.Name).Style.Font = New System.Drawing.Font(SupportDataGridView.Font, FontStyle.Regular)
+                    row.Cells(SupportRarity.Name).Style.Font = GetStyledFont(SupportDataGridView.Font, FontStyle.Regular)
                     row.Cells(SupportRarity.Name).Style.ForeColor = Color.Black
             End Select
             'IdolTypeに色付け
@@ -134,7 +134,7 @@ Partial Public Class Form1
             ' make near-hard edges. For a 200 px cell: type 0–98, skill 100–148, ability 150–200.
             cb.Positions = New Single() {0.0F, 0.49F, 0.5F, 0.74F, 0.75F, 1.0F}
 
-            Dim furikakekey As String = FavoriteDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            Dim furikakekey As String = Convert.ToString(FavoriteDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
             ' The cell text is the search key. With no matching IdolList row, MyIdolDR is Nothing
             ' and all three bands stay White.
             Dim MyIdolDR As IdolDBDataSet.IdolListRow = IdolDBDataSet.IdolList.FindBySearchName(furikakekey)
