@@ -118,6 +118,7 @@ Partial Public Class Form1
 
         g.FillRectangle(pgb, g.VisibleClipBounds)
         pgb.Dispose()
+        gpath.Dispose()
         g.Dispose()
         Tgt.Image = Res
     End Sub
