@@ -85,11 +85,11 @@ Partial Public Class Form1
             Dim DateFileDTTMP As String
             Dim DateFileDT As Date
             Dim DateTagDT As Date
-            Dim WebClient As New WebClient
+            Using WebClient As New WebClient
             WebClient.Encoding = System.Text.Encoding.UTF8
 
             DateFileDTTMP = WebClient.DownloadString(DateFile)
-            WebClient.Dispose()
+            End Using
 
             Date.TryParse(DateFileDTTMP, DateFileDT)
             Date.TryParse(DBTime.Tag, DateTagDT)
@@ -139,6 +139,7 @@ Partial Public Class Form1
             Dim Sert As Integer
 
             bmp = New Bitmap(rect.Width, rect.Height, Imaging.PixelFormat.Format32bppArgb)
+            Using bmp
             Using g = Graphics.FromImage(bmp)
                 g.CopyFromScreen(rect.X, rect.Y, 0, 0, rect.Size, CopyPixelOperation.SourceCopy)
             End Using
@@ -156,11 +157,12 @@ Partial Public Class Form1
                     End If
 
                     If Not File.Exists(imgPath & Format(fileCount, "00000") & ".jpg") Then
-                        bmp.Save(imgPath & Format(fileCount, "00000") & ".jpg")
+                        bmp.Save(imgPath & Format(fileCount, "00000") & ".jpg", Imaging.ImageFormat.Jpeg)
                         Sert = 1
                     End If
                 Loop Until Sert = 1
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show("画面キャプチャエラー 01" & Environment.NewLine & ex.Message, "エラー",
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
