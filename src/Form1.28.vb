@@ -220,7 +220,11 @@ Partial Public Class Form1
 
             For Each cellVal As DataGridViewRow In BatchDataGridView.Rows
                 For Each cellData As Object In cellVal.Cells
-                    writeLine = writeLine & cellData.value
+                    Dim cellText As String = Convert.ToString(cellData.value)
+                    If cellText.IndexOfAny({","c, """"c, ChrW(13), ChrW(10)}) >= 0 Then
+                        cellText = """" & cellText.Replace("""", """""") & """"
+                    End If
+                    writeLine = writeLine & cellText
                     writeLine = writeLine & ","
                 Next
                 If writeLine.EndsWith(",") Then writeLine = writeLine.Substring(0, writeLine.Length - 1)
