@@ -19,9 +19,9 @@ Partial Public Class Form1
         NoteTime = TempDec - LeadTime
         Decimal.TryParse(BaseScoreLabel.Tag, TempDec)
         BaseEva = TempDec
-        ' A failed parse leaves TempDec at 0, so an empty or zero note count makes this Decimal
-        ' division throw.
-        Dim NextNoteTime As Decimal = NoteTime / NoteNum
+        ' A failed parse leaves TempDec at 0, so an empty or zero note count gives 0 here
+        ' instead of a Decimal division.
+        Dim NextNoteTime As Decimal = If(NoteNum = 0, 0D, NoteTime / NoteNum)
 
         Dim SkillLv(6), SkillInt(6), SkillEff(6), BaseSkillEff(6), Backup(6), BaseBackup(6) As Decimal
         Dim IdolName(6), CenterType(6), SklDur(6), TriggerStr(6), SkillTgt(6) As String
