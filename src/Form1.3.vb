@@ -348,7 +348,7 @@ Partial Public Class Form1
     Sub ListExport()
         Try
             ' Overwrites the file on each save, in Shift_JIS.
-            Dim objStreamWriter As New StreamWriter(".\IdolData.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
+            Using objStreamWriter As New StreamWriter(".\IdolData.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
             Dim buf As String = ""
             ' This header is the first line of the file; each following line is one row.
             buf = "2,3,2,144"
@@ -367,6 +367,7 @@ Partial Public Class Form1
                 objStreamWriter.WriteLine(buf)
             Next
             objStreamWriter.Close()
+            End Using
         Catch ex As Exception
             MsgBox("終了時データ保存エラー 01" & Chr(13) & Chr(10) & ex.Message, vbCritical, "エラー")
         End Try
@@ -374,7 +375,7 @@ Partial Public Class Form1
 
     Sub PtListExport()
         Try
-            Dim objStreamWriter As New StreamWriter(".\PotentialData.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
+            Using objStreamWriter As New StreamWriter(".\PotentialData.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
             Dim buf As String
             buf = "2,3,2,144"
             objStreamWriter.WriteLine(buf)
@@ -384,6 +385,7 @@ Partial Public Class Form1
                 objStreamWriter.WriteLine(buf)
             Next
             objStreamWriter.Close()
+            End Using
         Catch ex As Exception
             MsgBox("終了時データ保存エラー 02" & Chr(13) & Chr(10) & ex.Message, vbCritical, "エラー")
         End Try
