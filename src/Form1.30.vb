@@ -134,10 +134,14 @@ Partial Public Class Form1
                 Select Case high
                     Case 0
                         Return TotalAry(0) - (TotalAry(0) * TotalAry(1) + TotalAry(0) * TotalAry(2) + TotalAry(0) * TotalAry(3) + TotalAry(0) * TotalAry(4) + TotalAry(0) * TotalAry(5)) / 2.0# _
-                            + (TotalAry(0) * TotalAry(1) * TotalAry(5) + TotalAry(0) * TotalAry(2) * TotalAry(5) + TotalAry(0) * TotalAry(3) * TotalAry(5) + TotalAry(0) * TotalAry(4) * TotalAry(5)) / 3.0# _
-                            - (TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(3) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(2) * TotalAry(3) * TotalAry(5) _
+                            + (TotalAry(0) * TotalAry(1) * TotalAry(2) + TotalAry(0) * TotalAry(1) * TotalAry(3) + TotalAry(0) * TotalAry(1) * TotalAry(4) + TotalAry(0) * TotalAry(2) * TotalAry(3) _
+                            + TotalAry(0) * TotalAry(2) * TotalAry(4) + TotalAry(0) * TotalAry(3) * TotalAry(4) _
+                            + TotalAry(0) * TotalAry(1) * TotalAry(5) + TotalAry(0) * TotalAry(2) * TotalAry(5) + TotalAry(0) * TotalAry(3) * TotalAry(5) + TotalAry(0) * TotalAry(4) * TotalAry(5)) / 3.0# _
+                            - (TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(3) + TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(4) + TotalAry(0) * TotalAry(1) * TotalAry(3) * TotalAry(4) + TotalAry(0) * TotalAry(2) * TotalAry(3) * TotalAry(4) _
+                            + TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(3) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(2) * TotalAry(3) * TotalAry(5) _
                             + TotalAry(0) * TotalAry(2) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(3) * TotalAry(4) * TotalAry(5)) / 4.0# _
-                            + (TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(3) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(3) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(2) * TotalAry(3) * TotalAry(4) * TotalAry(5)) / 5.0# _
+                            + (TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(3) * TotalAry(4) _
+                            + TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(3) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(1) * TotalAry(3) * TotalAry(4) * TotalAry(5) + TotalAry(0) * TotalAry(2) * TotalAry(3) * TotalAry(4) * TotalAry(5)) / 5.0# _
                             - TotalAry(0) * TotalAry(1) * TotalAry(2) * TotalAry(3) * TotalAry(4) * TotalAry(5) / 6.0#
                     Case 1
                         ' The parenthesised part is the five-rate all-equal expression. The rest
