@@ -518,7 +518,7 @@ PassStep2:
                 AppointMemberFromDB(TempIdol(ReflectionCount).SearchName, ReflectionCount)
             Next
 
-            UnitEVA(TempIdol, 1)
+            UnitElement = UnitEVA(TempIdol, 1)
 
             AppealCalcFlow(New Integer() {0, 1, 1, 1, 1, 1, 1, 1}, 0)
             CalcScore(TempBaseIdolNum)
