@@ -2,7 +2,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     Sub AblSel()
-        ' Holds at most 1001 keys, indices 0 to 1000.
+        ' Starts with room for 1001 keys, indices 0 to 1000, and grows when more are needed.
         Dim AblList(1000) As String
         Dim cnt As Integer = 0
 
@@ -91,6 +91,7 @@ Partial Class Form1
             ' Builds the key "interval/rate/duration" with "確率" removed from the rate and "の間"
             ' and "な間" removed from the duration, so it can match the item text in both option
             ' lists.
+            If cnt > UBound(AblList) Then ReDim Preserve AblList(cnt * 2)
             AblList(cnt) = row.AblInt & "/" & Replace(row.AblRate, "確率", "") & "/" & Replace(Replace(row.AblDur, "の間", ""), "な間", "")
             cnt += 1
         Next
