@@ -97,10 +97,11 @@ Partial Public Class Form1
                 ' Rows are slots 0 to 4 and columns are ticks 0 to 1600, so a TIMEcount above 1600
                 ' (a span over 160 seconds) would index past the end.
                 Dim PROBSUM0(4, 1600) As Double
-                For j = 0 To TIMEcount
+                ReDim REMAINtime(4)
+                For j = 1 To TIMEcount
                     ' Fires when the tick is a multiple of the interval in ticks, so an interval
-                    ' of 30 fires at ticks 0, 300 and 600. This loop starts at tick 0, so a single
-                    ' item fires at the very start.
+                    ' of 30 fires at ticks 300 and 600. This loop starts at tick 1, so a single
+                    ' item first activates after one full interval.
                     If j Mod (COMcount(i) * 10) = 0 Then
                         REMAINtime(0) = COMhit(i)
                     End If
@@ -145,6 +146,7 @@ Partial Public Class Form1
                         Dim BINmark(1600) As Double
                         ' Ticks start at 1 here, so each item first activates after one full
                         ' interval, e.g. at tick 300 for an interval of 30.
+                        ReDim REMAINtime(4)
                         For k = 1 To TIMEcount
                             If k Mod (COMcount(i) * 10) = 0 Then
                                 REMAINtime(0) = COMhit(i)
@@ -222,6 +224,7 @@ Partial Public Class Form1
                             If COMNUM = 3 Then
                                 Dim PROBSUM0(4, 1600) As Double
                                 Dim BINmark(1600) As Double
+                                ReDim REMAINtime(4)
                                 For x = 1 To TIMEcount
                                     If x Mod (COMcount(i) * 10) = 0 Then
                                         REMAINtime(0) = COMhit(i)
@@ -293,6 +296,7 @@ Partial Public Class Form1
                                     If COMNUM = 4 Then
                                         Dim PROBSUM0(4, 1600) As Double
                                         Dim BINmark(1600) As Double
+                                        ReDim REMAINtime(4)
                                         For y = 1 To TIMEcount
                                             If y Mod (COMcount(i) * 10) = 0 Then
                                                 REMAINtime(0) = COMhit(i)
@@ -375,6 +379,7 @@ Partial Public Class Form1
                                         For y = x To ARRcomNUM
                                             Dim PROBSUM0(4, 1600) As Double
                                             Dim BINmark(1600) As Double
+                                            ReDim REMAINtime(4)
                                             For z = 1 To TIMEcount
                                                 If z Mod (COMcount(i) * 10) = 0 Then
                                                     REMAINtime(0) = COMhit(i)
