@@ -157,11 +157,13 @@ Partial Public Class Form1
                         ' The skill terms follow the rarity clause in every branch. With no rarity
                         ' checked they are never added.
                         where = where & "Rarity='SR' AND AblInt='" & AblIntStr & "' AND AblRate='" & ablrate & "' AND AblDur='" & abldur & "'"
+                    Else
+                        where = ""
                     End If
                 End If
 
-                ' where is empty here only when no rarity is checked and either all or no types
-                ' are checked. The handler then returns without switching tabs.
+                ' where is empty here only when no rarity is checked. The handler then returns
+                ' without switching tabs.
                 If where = "" Then
                     'アイドル指定なしの場合
                     Exit Sub
