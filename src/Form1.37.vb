@@ -67,7 +67,7 @@ Partial Public Class Form1
                 Case Is = "Debut(10)"
                     pointArray = {25, 24, 23, 22, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 10
                     ' x4 is not kept for these courses. It is capped to x2 and written back to the
                     ' cell, so the grid shows the rate that is used, and needSkill below is scaled
@@ -79,7 +79,7 @@ Partial Public Class Form1
                 Case Is = "Debut(11)"
                     pointArray = {28, 27, 26, 25, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 11
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -89,7 +89,7 @@ Partial Public Class Form1
                     'Debutとは出走距離が異なる
                     pointArray = {31, 30, 28, 27, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 12
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -98,7 +98,7 @@ Partial Public Class Form1
                 Case Is = "Regular(13)"
                     pointArray = {34, 33, 31, 30, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 13
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -107,7 +107,7 @@ Partial Public Class Form1
                 Case Is = "Regular(14)"
                     pointArray = {37, 36, 35, 34, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 14
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -116,7 +116,7 @@ Partial Public Class Form1
                 Case Is = "Pro(15)"
                     pointArray = {40, 38, 36, 34, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 15
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -125,7 +125,7 @@ Partial Public Class Form1
                 Case Is = "Pro(16)"
                     pointArray = {44, 42, 40, 37, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 16
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -134,7 +134,7 @@ Partial Public Class Form1
                 Case Is = "Pro(17)"
                     pointArray = {47, 45, 43, 40, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 17
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -143,7 +143,7 @@ Partial Public Class Form1
                 Case Is = "Master(18)"
                     pointArray = {50, 48, 45, 43, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 18
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
@@ -152,7 +152,7 @@ Partial Public Class Form1
                 Case Is = "Master(19)"
                     pointArray = {53, 51, 48, 46, 0}
                     maxPoint = pointArray(rank)
-                    finalrace = pointArray(rank) * powerrate
+                    finalrace = pointArray(rank) * Math.Min(powerrate, 2)
                     needSkill = 19
                     If powerrate = 4 Then
                         Row.Cells(3).Value = "x2"
