@@ -9,7 +9,7 @@ Partial Public Class Form1
         ' This overwrites any existing file. The relative path resolves against the current
         ' working directory, and the Shift_JIS encoding must match the one SettingImport reads
         ' with.
-        Dim strWriter As New StreamWriter(".\Setting.ini", False, System.Text.Encoding.GetEncoding("shift_jis"))
+        Using strWriter As New StreamWriter(".\Setting.ini", False, System.Text.Encoding.GetEncoding("shift_jis"))
         ' SettingImport skips the Version key, so this value is not read back.
         SaveList = "Version=2,3,2,144"
         strWriter.WriteLine(SaveList)
@@ -125,6 +125,7 @@ Partial Public Class Form1
         End If
 
         strWriter.Close()
+        End Using
     End Sub
 
     Sub ListImport()
@@ -200,7 +201,7 @@ Partial Public Class Form1
         If Not File.Exists(FileName) Then
             Exit Sub
         End If
-        Dim strReader As New StreamReader(FileName, System.Text.Encoding.GetEncoding("shift_jis"))
+        Using strReader As New StreamReader(FileName, System.Text.Encoding.GetEncoding("shift_jis"))
         Dim CHK As Integer = 0
         Dim DecNum As Decimal = 0
         While strReader.Peek() > -1
@@ -246,6 +247,7 @@ Partial Public Class Form1
         'アップデートする
         IdolListTableAdapter.Update(IdolDBDataSet)
         strReader.Close()
+        End Using
     End Sub
     Sub PtListImport()
         Dim FileName As String
@@ -253,7 +255,7 @@ Partial Public Class Form1
         If Not File.Exists(FileName) Then
             Exit Sub
         End If
-        Dim strReader As New StreamReader(FileName, System.Text.Encoding.GetEncoding("shift_jis"))
+        Using strReader As New StreamReader(FileName, System.Text.Encoding.GetEncoding("shift_jis"))
         Dim RowData As String
         Dim CHK As Integer = 0
         While strReader.Peek() > -1
@@ -279,6 +281,7 @@ Partial Public Class Form1
             End If
         End While
         strReader.Close()
+        End Using
     End Sub
     Sub NotesListImport()
         ' The list is rebuilt on each call: table rows first, then the TempNotesListView items not
@@ -307,7 +310,7 @@ Partial Public Class Form1
         If Not File.Exists(FileName) Then
             Exit Sub
         End If
-        Dim strReader As New StreamReader(FileName, System.Text.Encoding.GetEncoding("shift_jis"))
+        Using strReader As New StreamReader(FileName, System.Text.Encoding.GetEncoding("shift_jis"))
         Dim RowData As String
         Dim RowCount As Decimal = 0
         While strReader.Peek() > -1
@@ -328,6 +331,7 @@ Partial Public Class Form1
 
         End While
         strReader.Close()
+        End Using
 
     End Sub
     Sub SettingImport()
@@ -435,6 +439,7 @@ Partial Public Class Form1
                 ' This searches child controls recursively by Name. In the Common section or
                 ' before any marker, a found control is left unchanged.
                 CTL = Me.Controls.Find(st1(0), True)
+                If CTL.Length = 0 Then Continue While
                 Select Case CVNo
                     Case 1 'Text
                         CTL(0).Text = st1(1)
