@@ -133,7 +133,7 @@ Partial Public Class Form1
                 Next
 
                 'ファイルに書き込み
-                Dim sw As New System.IO.StreamWriter(".\Favorite.txt", _
+                Using sw As New System.IO.StreamWriter(".\Favorite.txt", _
                         False, _
                         System.Text.Encoding.GetEncoding("shift_jis"))
 
@@ -155,6 +155,7 @@ Partial Public Class Form1
                 Next
 
                 sw.Close()
+                End Using
 
             ElseIf e.ColumnIndex = 2 And e.RowIndex >= 0 Then
                 'ユニット削除
@@ -183,7 +184,7 @@ Partial Public Class Form1
                 Next
 
                 'ファイルに書き込み
-                Dim sw As New System.IO.StreamWriter(".\Favorite.txt", _
+                Using sw As New System.IO.StreamWriter(".\Favorite.txt", _
                         False, _
                         System.Text.Encoding.GetEncoding("shift_jis"))
 
@@ -200,6 +201,7 @@ Partial Public Class Form1
                 Next
 
                 sw.Close()
+                End Using
 
             End If
         Catch ex As Exception
@@ -215,7 +217,7 @@ Partial Public Class Form1
 
         'ファイルに書き込み
         Try
-            Dim sw As New System.IO.StreamWriter(".\Favorite.txt", _
+            Using sw As New System.IO.StreamWriter(".\Favorite.txt", _
                                 False, _
                                 System.Text.Encoding.GetEncoding("shift_jis"))
 
@@ -232,6 +234,7 @@ Partial Public Class Form1
             Next
 
             sw.Close()
+            End Using
         Catch ex As Exception
             MsgBox("ユニット保存エラー" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "エラー")
         End Try

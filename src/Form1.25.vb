@@ -26,7 +26,7 @@ Partial Public Class Form1
             Dim encoding As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
             Dim fileName As String = "Caravan.csv"
             'そしてファイルを開いたりつくったりする Create.
-            Dim writer As New System.IO.StreamWriter(fileName, False, encoding)
+            Using writer As New System.IO.StreamWriter(fileName, False, encoding)
             Dim writeText_line As String = ""
             ' The header row comes from the column captions. The loader skips a row only when its
             ' first field is "日時", so column 0's caption has to stay exactly that.
@@ -56,6 +56,7 @@ Partial Public Class Form1
             Next
 
             writer.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show("ファイル出力エラー 01" + Environment.NewLine + ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -80,7 +81,7 @@ Partial Public Class Form1
         End If
 
         ' Code page 932 is Shift_JIS, the same encoding the save handler writes.
-        Dim MyReader As New TextFieldParser(CaravanFileName, System.Text.Encoding.GetEncoding(932))
+        Using MyReader As New TextFieldParser(CaravanFileName, System.Text.Encoding.GetEncoding(932))
 
         MyReader.TextFieldType = FieldType.Delimited
         MyReader.Delimiters = New String() {","}
@@ -94,6 +95,7 @@ Partial Public Class Form1
         Loop
 
         MyReader.Close()
+        End Using
 
         ' The list is cleared only after the whole file has been read, so the current rows stay if
         ' parsing throws before this point.

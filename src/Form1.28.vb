@@ -202,7 +202,7 @@ Partial Public Class Form1
             ' with that encoding.
             Dim sjisEnc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
             Dim fileName As String = "BatchCalc.csv"
-            Dim writer As New System.IO.StreamWriter(fileName, False, sjisEnc)
+            Using writer As New System.IO.StreamWriter(fileName, False, sjisEnc)
 
             Dim writeLine As String = ""
 
@@ -233,6 +233,7 @@ Partial Public Class Form1
                 writeLine = ""
             Next
             writer.Close()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("一括計算データ出力エラー" & Environment.NewLine & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
