@@ -204,6 +204,8 @@ Public Class CalculationTests
                              Assert.Contains("Cap00001.jpg", files)
                              Assert.Contains("Cap00002.jpg", files)
                              Assert.DoesNotContain(files, Function(n) n.Contains("\"))
+                             ' The file holds JPEG data, as its name says.
+                             Assert.Equal({&HFF, &HD8}, File.ReadAllBytes(Path.Combine(h.Folder, "Cap00001.jpg")).Take(2).Select(Function(b) CInt(b)))
 
                              f.CopyButton.PerformClick()
                              Dim text = Clipboard.GetText()

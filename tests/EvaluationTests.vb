@@ -66,6 +66,34 @@ Public Class EvaluationTests
     End Sub
 
     <Fact>
+    Public Sub ShowEvaButtonWorksBeforeASongIsChosen()
+        Using h As New FormHost(Unit("SSR[春風のステップ]朝比奈こはる"))
+            FormHost.Run(Sub()
+                             Dim f = h.Form
+                             Prepare(f)
+                             f.MusicTitleBox.Text = ""
+                             Assert.Equal("0", f.NotesLabel.Text)
+                             f.ShowEvaButton.PerformClick()
+                             Assert.Equal(64, f.ListView4.Items.Count)
+                             Assert.Equal("SSR[春風のステップ]朝比奈こはる", f.Label64.Text)
+                         End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EqualRatesShareTheChanceThatAnyOfThemFires()
+        ' n equal rates of 0.5: the base gets a 1/n share of 1 - 0.5^n.
+        Using h As New FormHost()
+            FormHost.Run(Sub()
+                             For n = 1 To 6
+                                 Dim rates = Enumerable.Repeat(0.5, n).ToArray()
+                                 Assert.Equal((1 - 0.5 ^ n) / n, h.Form.CalcCombRate(n, 0, rates, {}), 12)
+                             Next
+                         End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FocusSkillCountsOnlyInASingleTypeUnitAndAnEmptySlotShowsNothing()
         ' Centre: the Cool focus card; the rest Cool too, slot 4 empty; the guest decides the types.
         For Each guest In {"SR[静寂の図書館]黒川みお", "SSR[春風のステップ]朝比奈こはる"}

@@ -48,4 +48,12 @@ Public Class SaveTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SettingsOfAnOlderVersionSkipTheKeysThatNoLongerExist()
+        Using h As New FormHost(New Dictionary(Of String, String) From {{"Setting.ini", "Text" & vbCrLf & "OldLabel=1" & vbCrLf & "MusicTypeBox=クール" & vbCrLf}})
+            FormHost.Run(Sub() Assert.Equal("クール", h.Form.MusicTypeBox.Text))
+            Assert.Empty(h.Dialogs)
+        End Using
+    End Sub
+
 End Class

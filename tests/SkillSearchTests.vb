@@ -112,6 +112,14 @@ Public Class SkillSearchTests
                              Assert.Equal({"SSR[星降る回廊]青山しおり"}, cards(1))
                              Assert.Equal("9/中/しばらく", f.DataGridView2.Columns(0).HeaderText)
                              Assert.Equal("13/高/かなり", f.DataGridView2.Columns(1).HeaderText)
+
+                             ' With no rarity ticked no card matches, so the click stays on the results.
+                             f.TabControl1.SelectedTab = f.TabPage3
+                             SetFilter(f.CheckedListBox4, 0, False)
+                             SetFilter(f.CheckedListBox4, 1, False)
+                             GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                 Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
+                             Assert.Same(f.TabPage3, f.TabControl1.SelectedTab)
                          End Sub)
         End Using
     End Sub
