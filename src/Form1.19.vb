@@ -228,7 +228,7 @@ Partial Public Class Form1
         AppealCalcFlow({0, 1, 1, 1, 1, 1, 1, 1}, 0)
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ChgKanaToolStripMenuItem.Click
+    Private Sub ChgKanaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChgKanaToolStripMenuItem.Click
         Dim name As String = IdolDataGridView.SelectedRows(0).Cells(Backup3.Name).Value & ""
         ProfNameBox.Text = IdolDataGridView.SelectedRows(0).Cells(IdolName.Name).Value
         ComboBox1.Text = IdolDataGridView.SelectedRows(0).Cells(IdolName.Name).Value

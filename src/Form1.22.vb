@@ -10,7 +10,7 @@ Partial Public Class Form1
     '2013/10/18~ アイドル追加・削除　衣装跡地
 
     '追加
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles AddIdolButton.Click
+    Private Sub AddIdolButton_Click(sender As Object, e As EventArgs) Handles AddIdolButton.Click
         ' Rarity, type and name are required; the other fields may be empty.
         Dim Err As Boolean = AddIdol_RarityComboBox.Text = "" Or AddIdol_IdolTypeComboBox.Text = "" Or AddIdol_IdolNameTextBox.Text = ""
 
@@ -395,7 +395,7 @@ Partial Public Class Form1
 
 
     '削除
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles DelIdolButton.Click
+    Private Sub DelIdolButton_Click(sender As Object, e As EventArgs) Handles DelIdolButton.Click
         On Error Resume Next
         ' Deletion runs only when exactly one grid row is selected.
         If IdolDataGridView.SelectedRows.Count = 1 Then

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' control fired. The result is a DataView row-filter expression with each active condition
     ''' joined by AND.
     ''' </summary>
-    Private Sub RaraityVisibleComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RaritySelect.SelectedIndexChanged, TypeSelect.SelectedIndexChanged, CenterSelect.SelectedIndexChanged, AbilitySelect.SelectedIndexChanged, OtherSelect.SelectedIndexChanged, SearchSelect.TextChanged
+    Private Sub RaritySelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RaritySelect.SelectedIndexChanged, TypeSelect.SelectedIndexChanged, CenterSelect.SelectedIndexChanged, AbilitySelect.SelectedIndexChanged, OtherSelect.SelectedIndexChanged, SearchSelect.TextChanged
 
 
         ' An empty string means no condition so far. Each block adds " AND " only when a previous

@@ -232,7 +232,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SetSkillLvButton_Click(sender As Object, e As EventArgs) Handles SetAblLvButton.Click
+    Private Sub SetAblLvButton_Click(sender As Object, e As EventArgs) Handles SetAblLvButton.Click
         If SetAblLvButton.Tag = 0 Then
             SetAblLvButton.Tag = 1
             SetAblLvButton.Text = "特技Lv" & Environment.NewLine & "ALL10"

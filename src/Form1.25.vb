@@ -63,7 +63,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button9CaravanLoadButton_Click(sender As Object, e As EventArgs) Handles CaravanLoadButton.Click
+    Private Sub CaravanLoadButton_Click(sender As Object, e As EventArgs) Handles CaravanLoadButton.Click
 
         Dim CaravanView As New ArrayList
         Dim CaravanFileName = ".\Caravan.csv"

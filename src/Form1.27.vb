@@ -296,7 +296,7 @@ Partial Public Class Form1
         Me.TableLayoutPanel5.ResumeLayout()
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles StatisticsCopyButton.Click
+    Private Sub StatisticsCopyButton_Click(sender As Object, e As EventArgs) Handles StatisticsCopyButton.Click
         ' Clipboard.SetText rejects an empty string, so copying relies on calcStatistics having
         ' filled the box first.
         Clipboard.SetText(StatisticsTextBox.Text)

@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button3_Click_2(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         ' Tag toggles between 0 and 1; any other Tag value changes nothing here, but the
         ' statistics are still recalculated.

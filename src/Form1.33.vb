@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' Simulates every multiset of COMNUM checked items over TIMEcount ticks and lists each with
     ''' its mean trigger probability and uptime, highest probability first.
     ''' </summary>
-    Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' Counts minus one are last indices. With nothing checked in a list the value is -1 and
         ' that list's copy loop does not run.
         Dim skillNUM As Integer = CInt(CheckedListBox1.CheckedItems.Count - 1)

@@ -191,14 +191,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Cancels every user toggle, so the check boxes only show state. Label117_Click detaches this
-    ''' handler while it sets Checked itself, and attaches it again afterwards.
+    ''' Cancels every user toggle, so the check boxes only show state. ProfCaptionLabel_Click
+    ''' detaches this handler while it sets Checked itself, and attaches it again afterwards.
     ''' </summary>
-    Private Sub ListView1_ItemCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ProfileListView.ItemCheck
+    Private Sub ProfileListView_ItemCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ProfileListView.ItemCheck
         e.NewValue = e.CurrentValue
     End Sub
 
-    Private Sub ListView1_ItemSelectionChanged(ByVal sender As System.Object, _
+    Private Sub ProfileListView_ItemSelectionChanged(ByVal sender As System.Object, _
                                                ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles ProfileListView.ItemSelectionChanged
         Dim ProfText As String
         Dim ProfRow As PotentialDBDataSet.IdolProfileRow
@@ -219,7 +219,7 @@ Partial Public Class Form1
     ''' caption red. Clicking the red caption again resets all captions and lists this idol's cards
     ''' instead.
     ''' </summary>
-    Private Sub Label117_Click(ByVal sender As System.Windows.Forms.Label, ByVal e As System.EventArgs) Handles ProfAgeCaptionLabel.Click, ProfTypeCaptionLabel.Click, ProfHeightCaptionLabel.Click, ProfWeightCaptionLabel.Click, ProfBloodTypeCaptionLabel.Click, ProfDominantHandCaptionLabel.Click, ProfBustCaptionLabel.Click, ProfWaistCaptionLabel.Click, Label114.Click, ProfBirthdayCaptionLabel.Click, ProfSunSignCaptionLabel.Click, ProfBirthplaceCaptionLabel.Click
+    Private Sub ProfCaptionLabel_Click(ByVal sender As System.Windows.Forms.Label, ByVal e As System.EventArgs) Handles ProfAgeCaptionLabel.Click, ProfTypeCaptionLabel.Click, ProfHeightCaptionLabel.Click, ProfWeightCaptionLabel.Click, ProfBloodTypeCaptionLabel.Click, ProfDominantHandCaptionLabel.Click, ProfBustCaptionLabel.Click, ProfWaistCaptionLabel.Click, Label114.Click, ProfBirthdayCaptionLabel.Click, ProfSunSignCaptionLabel.Click, ProfBirthplaceCaptionLabel.Click
         Dim ProfText As String
         Dim ProfRow As PotentialDBDataSet.IdolProfileRow
         ProfText = ProfNameBox.Text
@@ -340,7 +340,7 @@ Partial Public Class Form1
                         For Each ProfitemR In Me.PotentialDBDataSet.IdolProfile.Select("ProfBirthday LIKE '" _
                                                                                       & Birthday.Replace("'", "''") & "月" & i & "日'")
                             ProfItem = New ListViewItem()
-                            ' Produces "Name(3日)". ListView1_ItemSelectionChanged splits at "(" to
+                            ' Produces "Name(3日)". ProfileListView_ItemSelectionChanged splits at "(" to
                             ' get the name back.
                             ProfItem.Text = ProfitemR.ProfName & "(" & i & "日)"
                             ProfileListView.Items.Add(ProfItem)
@@ -405,8 +405,8 @@ Partial Public Class Form1
             ProfileListView.Items.Clear()
             ProfileListView.CheckBoxes = True
             ' Detached so the Checked = True assignments below are not reverted by
-            ' ListView1_ItemCheck. It is attached again at the end of this branch.
-            RemoveHandler ProfileListView.ItemCheck, AddressOf ListView1_ItemCheck
+            ' ProfileListView_ItemCheck. It is attached again at the end of this branch.
+            RemoveHandler ProfileListView.ItemCheck, AddressOf ProfileListView_ItemCheck
             Dim rows As IdolDBDataSet.IdolListRow()
             ' The queries run SSR, SR, R, N, so the cards are grouped in that rarity order.
             rows = Me.IdolDBDataSet.IdolList.Select("Rarity = 'SSR'" & " AND " & "IdolName = '" & ProfText.Replace("'", "''") & "'")
@@ -467,7 +467,7 @@ Partial Public Class Form1
             ProfileListView.Columns(0).Width = ProfileListView.Columns(0).Width - 2
 
             ProfileListView.EndUpdate()
-            AddHandler ProfileListView.ItemCheck, AddressOf ListView1_ItemCheck
+            AddHandler ProfileListView.ItemCheck, AddressOf ProfileListView_ItemCheck
         End If
 
     End Sub

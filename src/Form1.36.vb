@@ -150,7 +150,7 @@ Partial Public Class Form1
     ''' Fills the profile fields, the card checklist and the card list view for the name in
     ''' ProfNameBox.
     ''' </summary>
-    Private Sub ComboBox11_TextChanged(sender As Object, e As EventArgs) Handles ProfNameBox.TextChanged
+    Private Sub ProfNameBox_TextChanged(sender As Object, e As EventArgs) Handles ProfNameBox.TextChanged
         'プロフィール
         EnableDoubleBuffering(ProfileTLP)
         Dim ProfileSingleRow As PotentialDBDataSet.IdolProfileRow
@@ -347,8 +347,8 @@ Partial Public Class Form1
         Me.ProfileListView.Items.Clear()
         Me.ProfileListView.CheckBoxes = True
         ' The ItemCheck handler is detached while items are added and checked, so restoring the
-        ' owned state does not run ListView1_ItemCheck. It is attached again at the end.
-        RemoveHandler Me.ProfileListView.ItemCheck, AddressOf ListView1_ItemCheck
+        ' owned state does not run ProfileListView_ItemCheck. It is attached again at the end.
+        RemoveHandler Me.ProfileListView.ItemCheck, AddressOf ProfileListView_ItemCheck
 
         Dim ProfileListViewLabels() As Label = {ProfAgeCaptionLabel, ProfTypeCaptionLabel, ProfHeightCaptionLabel, ProfWeightCaptionLabel,
                            ProfBloodTypeCaptionLabel, ProfDominantHandCaptionLabel, ProfBustCaptionLabel, ProfWaistCaptionLabel,
@@ -410,7 +410,7 @@ Partial Public Class Form1
         Me.ProfileListView.Columns(0).Width = -2
         Me.ProfileListView.Columns(0).Width = Me.ProfileListView.Columns(0).Width - 2
         Me.ProfileListView.EndUpdate()
-        AddHandler Me.ProfileListView.ItemCheck, AddressOf ListView1_ItemCheck
+        AddHandler Me.ProfileListView.ItemCheck, AddressOf ProfileListView_ItemCheck
     End Sub
 
     'Sub で宣言

@@ -587,7 +587,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DebugAutoFButton.Click
+    Private Sub DebugAutoFButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DebugAutoFButton.Click
 
 
         IdolListTab.TabPages.Add("編成評価")
@@ -608,7 +608,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ToolStripMenuItem1_Click_1(sender As Object, e As EventArgs) Handles CMenuRestIdolToolStripMenuItem.Click
+    Private Sub CMenuRestIdolToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CMenuRestIdolToolStripMenuItem.Click
 
         ' Does nothing without a selected unit row.
         If MemberDataGridView.SelectedRows.Count <= 0 Then Exit Sub
