@@ -38,7 +38,7 @@ Public Class AutoFormationTests
                              Assert.Equal(values(0).ToString(), f.EvaluationValueLabel.Text)
                              Assert.True(f.MemberTab.Enabled AndAlso f.IdolDataGridView.Enabled)
 
-                             ' Only 4 owned SSR can lead (SR are not counted, Form1.20:132), 6 or
+                             ' Only 4 owned SSR can lead (SR are not counted, Form1.AutoFormation.vb), 6 or
                              ' fewer, so a 全タイプ song lets SR centres into the search as well.
                              Assert.Contains(Enumerable.Range(0, 20), Function(r) ResultRow(f, r)(0).StartsWith("SR["))
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The DB update (DBUpdate_Click, Form1.24) against the data-server stand-in stubs/DataServer,
+''' The DB update (DBUpdate_Click, Form1.ToolButtons.vb) against the data-server stand-in stubs/DataServer,
 ''' which the program reaches through http_proxy.
 ''' </summary>
 Public Class DBUpdateTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The event point calculators (Form1.36-39): rows entered in DataGridView3 in each of the three
+''' The event point calculators (Form1.EventPoint*.vb): rows entered in DataGridView3 in each of the three
 ''' modes that Button1 cycles through, and the totals in Label16, 18, 19 and 21.
 ''' </summary>
 Public Class EventPointTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The profile browser (Form1.35-36): a profile chosen in ProfNameBox, the introductions, the
+''' The profile browser (Form1.Profile*.vb): a profile chosen in ProfNameBox, the introductions, the
 ''' caption search and the birthday tabs.
 ''' </summary>
 Public Class ProfileTests

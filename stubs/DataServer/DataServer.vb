@@ -1,5 +1,5 @@
 ' Stand-in for the program's data server (http://data.example/), which cannot be reached here.
-' DBUpdate_Click (src/Form1.24.vb) reads CGCDate.txt and downloads IdolDB.accdb from it.
+' DBUpdate_Click (src/Form1.ToolButtons.vb) reads CGCDate.txt and downloads IdolDB.accdb from it.
 ' This serves the files of one folder over HTTP on 127.0.0.1, whatever host the request names,
 ' so the program can be pointed at it through a proxy setting: http_proxy=http://127.0.0.1:PORT
 '
