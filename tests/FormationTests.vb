@@ -5,7 +5,7 @@
 Public Class FormationTests
 
     ''' <summary>Raises a grid's protected mouse or cell event, as a click of the user would.</summary>
-    Private Shared Sub Raise(grid As DataGridView, name As String, e As EventArgs)
+    Friend Shared Sub Raise(grid As DataGridView, name As String, e As EventArgs)
         GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
                                         Nothing, {e.GetType()}, Nothing).Invoke(grid, {e})
     End Sub

@@ -104,8 +104,7 @@ Public Class SkillSearchTests
                              ' A click on the row's button lists, per skill, the SSR and SR cards of the
                              ' ticked types (not キュート) that have it.
                              Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value = "9/中/しばらく" AndAlso r.Cells(4).Value = "13/高/かなり")
-                             GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                 Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
+                             FormationTests.Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(0, row.Index))
                              Assert.Same(f.TabPage4, f.TabControl1.SelectedTab)
                              Dim cards = Function(c As Integer) f.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(c).Value & "").Where(Function(s) s <> "").OrderBy(Function(s) s).ToArray()
                              Assert.Equal({"SR[静寂の図書館]黒川みお", "SSR[月影のソナタ]氷室れいな"}, cards(0))
@@ -117,8 +116,7 @@ Public Class SkillSearchTests
                              f.TabControl1.SelectedTab = f.TabPage3
                              SetFilter(f.CheckedListBox4, 0, False)
                              SetFilter(f.CheckedListBox4, 1, False)
-                             GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                 Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
+                             FormationTests.Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(0, row.Index))
                              Assert.Same(f.TabPage3, f.TabControl1.SelectedTab)
                          End Sub)
         End Using
