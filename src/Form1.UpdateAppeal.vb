@@ -54,7 +54,7 @@ Partial Public Class Form1
 
         ' The support grid has no guest slot, so every row uses the Sup columns.
         For Each row As DataGridViewRow In SupportDataGridView.Rows
-            If row.Cells(SupportSearchName.Name).Value IsNot Nothing AndAlso Not IsDBNull(row.Cells(SupportSearchName.Name).Value) Then
+            If row.Cells(SupportSearchName.Name).Value & "" <> "" Then
                 Dim upd As IdolDBDataSet.IdolListRow = IdolDBDataSet.IdolList.FindBySearchName(row.Cells(SupportSearchName.Name).Value)
                 If upd IsNot Nothing Then
                     row.Cells(SupportVocal.Name).Value = upd.SupVo
@@ -123,7 +123,7 @@ Partial Public Class Form1
         Next
 
         For Each row As DataGridViewRow In SupportDataGridView.Rows
-            If row.Cells(SupportSearchName.Name).Value IsNot Nothing AndAlso Not IsDBNull(row.Cells(SupportSearchName.Name).Value) Then
+            If row.Cells(SupportSearchName.Name).Value & "" <> "" Then
                 Dim upddata As IdolDBDataSet.IdolListRow = IdolDBDataSet.IdolList.FindBySearchName(row.Cells(SupportSearchName.Name).Value)
                 If upddata IsNot Nothing Then
                     row.Cells(SupportVocal.Name).Value = upddata.SupVo
