@@ -63,9 +63,7 @@ Partial Public Class Form1
 
         ' The horizontal midline sits at half the fixed 120 px height, at y = 60.
         g.DrawLine(p, 0, CType(Me.AblLifePictureBox.Height / 2, Integer), Me.AblLifePictureBox.Width, CType(Me.AblLifePictureBox.Height / 2, Integer))
-        Dim myFont As New Font("MS UI Gothic", 9, FontStyle.Bold)
-        myFont.Dispose()
-        myFont = New Font("MS UI Gothic", 8.5, FontStyle.Regular)
+        Dim myFont As New Font("MS UI Gothic", 8.5, FontStyle.Regular)
         ' The two-line caption starts 30 px above the bottom edge, at y = 90. Its vertical
         ' position does not change with the zoom because the height is fixed.
         g.DrawString("計算ボタンを押すと更新されます。" & System.Environment.NewLine & "緑は平均推移を示します。赤線範囲内に約90%で収束します。", myFont, Brushes.Black, 1, Me.AblLifePictureBox.Height - 30)
