@@ -134,7 +134,7 @@ Public Class FormationTests
     End Sub
 
     ''' <summary>Asks the form on its UI thread, every 100 ms for up to 5 s, until the condition holds.</summary>
-    Private Shared Function WaitUntil(h As FormHost, condition As Func(Of CGCalc.Form1, Boolean)) As Boolean
+    Friend Shared Function WaitUntil(h As FormHost, condition As Func(Of CGCalc.Form1, Boolean)) As Boolean
         Dim done As Boolean = False
         For i = 1 To 50
             FormHost.Run(Sub() done = condition(h.Form))

@@ -264,6 +264,8 @@ Public Class IdolListTests
                              click = FormationTests.CellOnScreen(f.IdolDataGridView, 3, row.Index)
                          End Sub)
             FormationTests.Xdo("mousemove {0} {1} sleep 0.2 click 3 sleep 0.5", click.X, click.Y)
+            ' Under load the click can arrive after the sleep, so the asserts wait until it has selected the row.
+            FormationTests.WaitUntil(h, Function(f) CStr(f.IdolDataGridView.SelectedRows(0).Cells(f.SearchName.Name).Value) = "R[小さな冒険]橘ことね")
             Try
                 FormHost.Run(Sub()
                                  Dim f = h.Form
